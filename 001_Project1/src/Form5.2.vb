@@ -191,7 +191,7 @@ errTrueFalse:
 		dia1 = Today
 		Year1 = Year(dia1)
 		Month_Renamed = Month(dia1)
-		Dias = Day(dia1)
+		Dias = DateAndTime.Day(dia1)
 		'CALCULO LOS DIAS (LOS SUMO)
 		If Month_Renamed = 1 Then
 			Días = 0

@@ -1,8 +1,6 @@
 Partial Public Class form5
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function mciExecute Lib "winmm.dll" (ByVal lpstrCommand As String) As Long
-
     ''' <summary>
     ''' Derives an approximate moon phase for the picked day by adding a month offset and a year
     ''' offset to the day number, then writes the phase name to Label6 and Label1.
@@ -190,7 +188,7 @@ Partial Public Class form5
 
         PictureBox1.Enabled = True
         Label1.Text = ""
-        habilita()
+        Form3.habilita()
         Form3.Text1.Enabled = True
         Form3.Text1.Visible = True
         Form3.Text2.Visible = True

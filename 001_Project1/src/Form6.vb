@@ -300,6 +300,23 @@ Partial Public Class Form6
     End Function
 
     ''' <summary>
+    ''' Unlocks the boxes that inhabilita locks, for a new entry.
+    ''' </summary>
+    Function habilita() As Boolean
+        Me.Text6.Enabled = True
+        Me.Text9.Enabled = True
+        Me.Text5.Enabled = True
+        Me.Text1.Enabled = True
+        Me.TextBox7.Enabled = True
+        Me.TextBox3.Enabled = True
+        Me.TextBox2.Enabled = True
+        Me.TextBox4.Enabled = True
+        Me.TextBox5.Enabled = True
+        Me.Text2.Enabled = True
+        Me.Text3.Enabled = True
+    End Function
+
+    ''' <summary>
     ''' Makes the data boxes read-only for browsing. TextBox6 is not among them and keeps its state.
     ''' </summary>
     Function inhabilita() As Boolean

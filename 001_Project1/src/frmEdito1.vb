@@ -710,7 +710,7 @@ errl1:
 	Private Sub Label4_Click(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label4.Click
 		' Starts Form2.Timer2 before opening the page. Show command 1 is SW_SHOWNORMAL.
 		Form2.Timer2.Enabled = True
-		ShellExecute(Me.Handle.ToInt32, "open", "enviar.htm", vbNullString, vbNullString, 1)
+		form5.ShellExecute(Me.Handle.ToInt32, "open", "enviar.htm", vbNullString, vbNullString, 1)
 	End Sub
 	
 	Private Sub Label4_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label4.MouseLeave
