@@ -8,4 +8,4 @@ packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages:
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 export LANG=es_AR.UTF-8 MONO_IOMAP=all
 xvfb-run -a mono "$runner" \
-    001_Project1/tests/Project1.Tests/bin/Debug/net48/Project1.Tests.dll -noshadow
+    001_Project1/tests/Project1.Tests/bin/Debug/net48/Project1.Tests.exe -noshadow

@@ -698,10 +698,9 @@ Partial Public Class form5
 
         Dim NumeroMes As String = ""
         NumeroMes = NumeroMes & MonthCalendar2.SelectionEnd
-        ' This takes the fifth character of the culture-formatted date. With dd/MM/yyyy,
-        ' "15/08/2023" gives "8", only the last digit of the month. With d/M/yyyy, "5/8/2023"
-        ' gives "2", so the result depends on the regional date format.
-        Form6.TextBox6.Text = Mid(NumeroMes, 5, 1)
+        ' The month number, as PictureBox3_Click stores it and PictureBox2_Click searches it:
+        ' "15/08/2023" gives "8", "15/12/2026" gives "12".
+        Form6.TextBox6.Text = Month(MonthCalendar2.SelectionEnd)
 
     End Sub
 

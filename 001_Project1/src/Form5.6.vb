@@ -345,6 +345,42 @@ Partial Public Class form5
         End Try
         Label15.Visible = True
     End Sub
+    ''' <summary>
+    ''' Opens the women's agenda on Form6 with the same steps as PictureBox10_Click and
+    ''' PictureBox11_Click, leaving Form6's CheckBox1 the one checked.
+    ''' </summary>
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        Form2.Timer2.Enabled = True
+        mciExecute("Close All")
+        AyudaInvisivle()
+        BordeStyl()
+        PictureBox37.Visible = True
+        Label19.Visible = True
+        MonthCalendar1.Visible = False
+        MonthCalendar2.Visible = False
+        MonthCalendar3.Visible = False
+        MonthCalendar4.Visible = False
+        MonthCalendar5.Visible = False
+        MonthCalendar6.Visible = False
+        frmEdito1.Visible = False
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        Timer3.Enabled = False
+
+        Form6.Show()
+        Form6.BringToFront()
+        Form6.CheckBox1.Checked = True
+        Form1.CheckBox1.Checked = False
+        Form3.CheckBox1.Checked = False
+        frmEdito1.CheckBox1.Checked = False
+        Form1.Visible = False
+        Form3.Visible = False
+        Label1.Text = ""
+        PictureBox2.Visible = True
+        PictureBox4.Visible = True
+        PictureBox5.Visible = True
+        Label15.Visible = True
+    End Sub
     Private Sub PictureBox10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseLeave
         Label6.Text = ""
     End Sub

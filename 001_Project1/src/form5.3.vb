@@ -36,7 +36,7 @@ Partial Public Class form5
         End If
         mnuArchivo.Visible = True
         Label3.Visible = True
-        Label3.Text = "Menstruasté Hoy"
+        Label3.Text = "Menstruasté Hoy..."
         MonthCalendar1.ShowTodayCircle = True
         Label13.Visible = True
         TextBox8.Visible = False

@@ -48,6 +48,15 @@ Friend Module Program
         Raise(Box, "Leave", EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' Run as a program: starts Agenda Mujer and clicks "Salir", which must end the process.
+    ''' </summary>
+    Sub Main()
+        Forms.Form2.Show()
+        Click(Forms.form5.Label17)
+        Environment.Exit(3)
+    End Sub
+
     Sub PickDate(ByVal Calendar As MonthCalendar, ByVal Day As Date)
         Calendar.SetDate(Day)
         Raise(Calendar, "DateSelected", New DateRangeEventArgs(Day, Day))
@@ -100,6 +109,17 @@ Public MustInherit Class ProgramTest
             If Button Is Nothing Then Button = CType(Dialog.AcceptButton, Button)
             Button.PerformClick()
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program with a password and a secret name saved, and logs in.
+    ''' </summary>
+    Protected Sub LogIn()
+        File.WriteAllText("senha.Age", "luna1" & vbCrLf)
+        File.WriteAllText("olvido.Age", "Selene" & vbCrLf)
+        Forms.Form2.Show()
+        Enter(Forms.form5.TextBox5, "luna1")
+        Leave(Forms.form5.TextBox5)
     End Sub
 
     Protected Overridable Sub Dispose() Implements IDisposable.Dispose
