@@ -89,7 +89,7 @@ Public MustInherit Class ProgramTest
     End Sub
 
     ''' <summary>
-    ''' The replies for the next dialogs, one each: the button to press or the text to type.
+    ''' The replies for the next dialogs, one each: the button to press, or the text to type (a file's path in a file dialog).
     ''' A dialog with no reply left is accepted.
     ''' </summary>
     Protected Sub Answer(ByVal ParamArray Texts() As String)
@@ -103,10 +103,13 @@ Public MustInherit Class ProgramTest
             Dim Reply As String = If(Replies.Count > 0, Replies.Dequeue(), "")
             Dim Message As FieldInfo = Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dialogs.Add(If(Message IsNot Nothing, CStr(Message.GetValue(Dialog)), String.Join(" ", Dialog.Controls.OfType(Of Label)().Select(Function(l) l.Text))))
-            Dim Box As TextBox = Dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
-            If Box IsNot Nothing AndAlso Reply <> "" Then Box.Text = Reply
-            Dim Button As Button = Dialog.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = Reply)
-            If Button Is Nothing Then Button = CType(Dialog.AcceptButton, Button)
+            Dim Buttons As IEnumerable(Of Button) = Dialog.Controls.OfType(Of Button)()
+            Dim Button As Button = Buttons.FirstOrDefault(Function(b) b.Text = Reply)
+            If Button Is Nothing AndAlso Reply <> "" Then
+                Dialog.Controls.Cast(Of Control)().First(Function(c) TypeOf c Is TextBox OrElse
+                    (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)).Text = Reply
+            End If
+            If Button Is Nothing Then Button = If(CType(Dialog.AcceptButton, Button), Buttons.First(Function(b) b.Text = "OK"))
             Button.PerformClick()
         Next
     End Sub
