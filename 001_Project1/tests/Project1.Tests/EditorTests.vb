@@ -28,12 +28,7 @@ Public Class EditorTests
         OpenEditor()
         With Forms.frmEdito1
             .txtEdit.Text = "Poema de luna"
-            Dim Page As New StringWriter
-            Dim Screen As TextWriter = Console.Out
-            Console.SetOut(Page)
-            Click(.Label3)
-            Console.SetOut(Screen)
-            Assert.Equal("Poema de luna" & Environment.NewLine, Page.ToString())
+            Assert.Equal("Poema de luna" & Environment.NewLine, Printed(.Label3))
             Click(.Label9)
             Click(.Label10)
             Click(.Label11)

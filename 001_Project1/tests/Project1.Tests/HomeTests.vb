@@ -7,7 +7,7 @@ Public Class HomeTests
             Click(.PictureBox1)
             Click(.Label19)
             Assert.True(.Label20.Visible)
-            Assert.StartsWith("Marcá tu Ciclo Menstrual", .Label20.Text)
+            Assert.StartsWith("Hacé Click en el almanaque con lapiz", .Label20.Text)
             Assert.True(Forms.Form7.Label3.Visible)
             Assert.StartsWith("Colocá tu seña", Forms.Form7.Label1.Text)
             Click(.Label20)

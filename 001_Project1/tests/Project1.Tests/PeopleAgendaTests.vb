@@ -79,12 +79,8 @@ Public Class PeopleAgendaTests
     <Fact> Sub PrintsSevenFieldsWithoutPirulon()
         LogIn()
         SavePerson("Pedro", "15/12/2026 café")
-        Dim Page As New StringWriter
-        Dim Screen As TextWriter = Console.Out
-        Console.SetOut(Page)
-        Click(Forms.Form3.Label4)
-        Console.SetOut(Screen)
+        Dim Page As String = Printed(Forms.Form3.Label4)
         Assert.Equal({"Pedro", "4444-5555", "Sarmiento 123", "Rosario", "Santa Fe", "luna@correo.ar", "20123456", ""},
-                     Page.ToString().Split({Environment.NewLine}, StringSplitOptions.None))
+                     Page.Split({Environment.NewLine}, StringSplitOptions.None))
     End Sub
 End Class

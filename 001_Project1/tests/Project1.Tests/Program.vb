@@ -57,6 +57,21 @@ Friend Module Program
         Environment.Exit(3)
     End Sub
 
+    ''' <summary>
+    ''' What the printer sends to standard output while the control is clicked.
+    ''' </summary>
+    Function Printed(ByVal Target As Control) As String
+        Dim Page As New StringWriter
+        Dim Screen As TextWriter = Console.Out
+        Console.SetOut(Page)
+        Try
+            Click(Target)
+        Finally
+            Console.SetOut(Screen)
+        End Try
+        Return Page.ToString()
+    End Function
+
     Sub PickDate(ByVal Calendar As MonthCalendar, ByVal Day As Date)
         Calendar.SetDate(Day)
         Raise(Calendar, "DateSelected", New DateRangeEventArgs(Day, Day))

@@ -95,12 +95,8 @@ Public Class WomenAgendaTests
     <Fact> Sub PrintsTheElevenBoxes()
         OpenAgenda()
         SaveEntry()
-        Dim Page As New StringWriter
-        Dim Screen As TextWriter = Console.Out
-        Console.SetOut(Page)
-        Click(Forms.Form6.Label4)
-        Console.SetOut(Screen)
-        Dim Lines() As String = Page.ToString().Split({Environment.NewLine}, StringSplitOptions.None)
+        Dim Page As String = Printed(Forms.Form6.Label4)
+        Dim Lines() As String = Page.Split({Environment.NewLine}, StringSplitOptions.None)
         Assert.Equal(12, Lines.Length)
         Assert.Equal("Estas sociable", Lines(5))
         Assert.Equal("Hoy me siento bien", Lines(10))
@@ -108,6 +104,7 @@ Public Class WomenAgendaTests
 
     <Fact> Sub NameIsSavedAndGreeted()
         OpenAgenda()
+        Click(Forms.Form6.PictureBox3)
         Enter(Forms.Form6.TextBox1, "Luna")
         Assert.Equal("Luna", File.ReadAllLines("nombre.Age")(0))
         Assert.Equal("Hola, todo lo mejor para vos ", Forms.Form6.Label8.Text)
