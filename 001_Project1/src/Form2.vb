@@ -77,8 +77,8 @@ Public Class Form2
             invisible()                                 ' Desaparece el "control group box"
             form5.TextBox8.Visible = False
             form5.Label1.Text = "Anotá una contraseña, y ENTER"
-            form5.TextBox4.Focus()
             form5.TextBox4.Visible = True           ' Mensaje genérico, oculto la Password del Call Sign
+            form5.TextBox4.Focus()
             form5.TextBox5.Visible = False
             form5.TextBox6.Visible = True
             form5.Button1.Visible = False

@@ -514,6 +514,7 @@ errTrueFalse:
 		mnuOp.BackColor = System.Drawing.Color.White
 		Form6.Visible = False
 		Form3.Visible = False
+		Form1.Visible = False
 		frmEdito1.Visible = False
 		Form7.Visible = True
 		PictureBox2.Visible = False

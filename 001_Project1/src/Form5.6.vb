@@ -298,8 +298,8 @@ Partial Public Class form5
         PictureBox1.Enabled = True
         Label1.Text = ""
         Form1.Text1.Enabled = True
-        Form3.Text2.Enabled = True
-        Form3.Text3.Enabled = True
+        Form1.Text2.Enabled = True
+        Form1.Text3.Enabled = True
 
         Form1.Text1.Visible = True
         Form1.Text2.Visible = True
@@ -422,7 +422,7 @@ Partial Public Class form5
         Do
             If Form1.Pesquisa.AbsolutePosition > (-1) Then
                 Form1.Atualiza_Campos_Pesquisa_SQL()
-                mens = Str(i + 1) & "º Fecha no encontrada: " + Form1.Pesquisa.Fields("Nome").Value
+                mens = Str(i + 1) & "º Fecha encontrada: " + Form1.Pesquisa.Fields("Nome").Value
                 num = MsgBox(mens, MsgBoxStyle.Information)
                 i = i + 1
                 ' Each shown record moves the cursor one place on, and the loop stops after corre

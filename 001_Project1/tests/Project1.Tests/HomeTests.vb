@@ -35,6 +35,12 @@ Public Class HomeTests
             Click(.mnuOp)
             Assert.False(Forms.Form6.Visible)
             Assert.True(Forms.Form7.Visible)
+            Click(.PictureBox11)
+            Click(.mnuArchivo)
+            Assert.False(Forms.Form1.Visible)
+            Click(.PictureBox11)
+            Click(.mnuOp)
+            Assert.False(Forms.Form1.Visible)
         End With
     End Sub
 

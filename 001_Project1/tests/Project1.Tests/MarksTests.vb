@@ -22,6 +22,7 @@ Public Class MarksTests
     <Fact> Sub HowYouAreIsOnePerGroup()
         LogIn()
         With Forms.form5
+            Assert.Equal(ToolStripItemPlacement.Main, .mnuOp.Placement)
             Mark(.ToolStripMenuItem1, .ToolStripMenuItem2, .Label2, "Estas sociable")
             Mark(.TranquilidadToolStripMenuItem, .IntuicionToolStripMenuItem, .Label8, "Estoy con intuición")
             Mark(.FatigaToolStripMenuItem, .CambiosFisicosToolStripMenuItem, .Label5, "Siento cambios físicos")

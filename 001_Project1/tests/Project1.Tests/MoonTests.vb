@@ -21,7 +21,7 @@ Public Class MoonTests
         LogIn()
         With Forms.form5
             Click(.PictureBox2)
-            PickDate(.MonthCalendar4, New Date(2017, 11, 12))
+            PickDate(.MonthCalendar4, New Date(2015, 8, 6))
             Assert.Equal("Luna Menguante", .Label6.Text)
             Assert.Equal("Luna Menguante", .Label1.Text)
         End With

@@ -7,6 +7,7 @@ Public Class StartTests
         Assert.Same(Forms.Form2, Forms.form5.MdiParent)
         Assert.Equal("Anotá una contraseña, y ENTER", Forms.form5.Label1.Text)
         Assert.True(Forms.form5.TextBox4.Visible)
+        Assert.Same(Forms.form5.TextBox4, Forms.form5.ActiveControl)
         Assert.StartsWith("Luna", Forms.form5.Label14.Text)
     End Sub
 End Class
