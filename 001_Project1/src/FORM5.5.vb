@@ -58,6 +58,21 @@ Partial Public Class form5
     End Sub
     Private Sub AnimalesDeIndoleMágicoToolStripMenuItem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AnimalesDeIndoleMágicoToolStripMenuItem.Click
 
+        If AnimalesDeIndoleMágicoToolStripMenuItem.Checked = True Then
+
+            RelacionesSexualesToolStripMenuItem.Checked = False
+            InteraccionConHombreMujeresToolStripMenuItem.Checked = False
+            RecurrentesToolStripMenuItem.Checked = False
+            ColoresiNtensosToolStripMenuItem.Checked = False
+            PofeicosOPsiquicosToolStripMenuItem.Checked = False
+            MiedosToolStripMenuItem.Checked = False
+            ConFamiliaresToolStripMenuItem.Checked = False
+
+        Else
+
+            AnimalesDeIndoleMágicoToolStripMenuItem.Checked = True
+
+        End If
         Label9.Visible = True
         Label9.Text = " Animales Mágicos"
         Label13.Visible = True
@@ -155,6 +170,7 @@ Partial Public Class form5
         Label14.Visible = True
         Timer1.Enabled = False
         Timer2.Enabled = False
+        Timer3.Enabled = False
         Call AyudaInvisivle()
         MonthCalendar1.Visible = False
         MonthCalendar2.Visible = False
@@ -398,6 +414,8 @@ Partial Public Class form5
         ' literal. Entries are found only if Nome was saved in the same date format.
         SQL = "SELECT * FROM Agenda_Eletronica WHERE Nome LIKE'" + Replace(primeiralect, "'", "''") + "*' ORDER BY Nome;"
         Form6.Pesquisa = Form6.Agenda.OpenRecordset(SQL, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Form6.Pesquisa.EOF Then Form6.Pesquisa.MoveLast() : Form6.Pesquisa.MoveFirst()
         ' Str leaves a leading space for the sign of a positive number, so a count of 3 reads "...
         ' =  3".
         Texto = "Apresentou total de Nomes ou Dias = " & Str(Form6.Pesquisa.RecordCount)
@@ -584,9 +602,9 @@ Partial Public Class form5
         FileOpen(Numerodoarquivo, NombreArchivo, OpenMode.Input)
         Arquivo = LineInput(Numerodoarquivo)
         TextBox4.Text = Arquivo
-        FileClose(1)
+        FileClose(Numerodoarquivo)
 
-        If Dir(CMDialog1Open.FileName) = "" Then
+        If Dir(NombreArchivo) = "" Then
         Else
             Form7.PictureBox1.Visible = True
             CMDialog1Open.Reset()
@@ -785,6 +803,7 @@ Partial Public Class form5
         ' InputBox returns "", the pattern becomes '*', and every record matches.
         SQL = "SELECT * FROM Agenda_Eletronica WHERE Pirulon LIKE'" + Replace(Mid(Teste, 1, 2), "'", "''") + "*' ORDER BY Pirulon;"
         Form3.Pesquisa = Form3.Agenda.OpenRecordset(SQL, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        If Not Form3.Pesquisa.EOF Then Form3.Pesquisa.MoveLast() : Form3.Pesquisa.MoveFirst()
         Texto = "Apresentou total de Nomes ou Dias = " & Str(Form3.Pesquisa.RecordCount)
         Resposte = MsgBox(Texto, MsgBoxStyle.Information)
         TotalRegistros = Form3.Pesquisa.RecordCount

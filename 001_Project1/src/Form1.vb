@@ -94,9 +94,9 @@ Public Class Form1
         ' A dynaset is needed because AddNew, Update and Delete all go through Tabela_Agenda.
         Tabela_Agenda = Agenda.OpenRecordset("Agenda_Eletronica3", RecordsetTypeEnum.dbOpenDynaset)
 
-        ' DAO raises an error on MoveFirst when the recordset is empty, so the table must hold at
-        ' least one row.
-        Tabela_Agenda.MoveFirst()
+        ' DAO raises an error on MoveFirst when the recordset is empty, as it is once every
+        ' activity is deleted.
+        If Not Tabela_Agenda.EOF Then Tabela_Agenda.MoveFirst()
         Label15.Enabled = False
         Dim Arquivo, Linha
         OpenFileDialog1.Dispose()
@@ -106,14 +106,16 @@ Public Class Form1
             NomeArchivo = "nombre.Age"
         End With
         Arquivo = FreeFile()
-        ' This relative name is resolved against the current directory. Input mode raises an error
-        ' if the file does not exist.
+        ' This relative name is resolved against the current directory. Until TextBox1_KeyPress
+        ' first writes it there is no file, and TextBox1 stays empty.
         NomeArchivo = "nombre.Age"
-        FileOpen(Arquivo, NomeArchivo, OpenMode.Input)
-        ' Only the first line is read, matching the single line that TextBox1_KeyPress writes.
-        Linha = LineInput(Arquivo)
-        TextBox1.Text = Linha
-        FileClose(1)
+        If Dir(NomeArchivo) <> "" Then
+            FileOpen(Arquivo, NomeArchivo, OpenMode.Input)
+            ' Only the first line is read, matching the single line that TextBox1_KeyPress writes.
+            Linha = LineInput(Arquivo)
+            TextBox1.Text = Linha
+            FileClose(Arquivo)
+        End If
 
         If Dir(OpenFileDialog1.FileName) = "" Then
             Exit Sub
@@ -193,6 +195,7 @@ Public Class Form1
     End Sub
 
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
+        Label15.Enabled = False
         form5.PictureBox10.Enabled = True
         inhabilita()
         Tabela_Agenda.MovePrevious()
@@ -255,8 +258,9 @@ Public Class Form1
         ' After a Delete, the row must be left before fields are read again.
         Tabela_Agenda.MoveNext()
         If Tabela_Agenda.EOF Then
-            Tabela_Agenda.MoveLast()
+            ' With the last row deleted there is none to show, and the errors are passed over.
             On Error Resume Next
+            Tabela_Agenda.MoveLast()
         End If
         Label15.Enabled = False
         form5.PictureBox10.Enabled = True
@@ -419,6 +423,7 @@ Public Class Form1
         Call invisible()
         Call AyudaInvisivle()
         form5.TextBox8.Visible = False
+        Label15.Enabled = False
         form5.PictureBox10.Enabled = True
         Tabela_Agenda.MoveLast()
 

@@ -30,13 +30,13 @@ Public Class Form2
 
         Dim lngl As Integer
 
-        ' The buffer is as long as the long path, e.g. a 40-character path gives 40 spaces, and
-        ' the API writes the short form into it.
-        Dim archivoCorto As String = Space(tamaño)
+        ' The buffer has room for the long path and its terminator, e.g. a 40-character path
+        ' gives 41 spaces. The API writes the short form into it and returns its length.
+        Dim archivoCorto As String = Space(tamaño + 1)
 
-        lngl = GetShortPathName(archivo, archivoCorto, tamaño)
+        lngl = GetShortPathName(archivo, archivoCorto, tamaño + 1)
 
-        Return archivoCorto.ToString
+        Return Mid(archivoCorto, 1, lngl)
     End Function
 
     'Sub Ejecutar es la que se llama desde el formulario segundo "Form6" cuando se quiere hacer sonar un mp3, wav, etc.

@@ -238,10 +238,11 @@ Partial Friend Class Form3
         ' go through Tabela_Agenda.
         Agenda = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\Agenda.mdb", False)
         Tabela_Agenda = Agenda.OpenRecordset("Agenda_Eletronica", DAO.RecordsetTypeEnum.dbOpenDynaset)
-        ' An empty table has no first record, so loading this screen needs at least one row in
-        ' Agenda_Eletronica.
-        Tabela_Agenda.MoveFirst()
-        Atualiza_Campos()
+        ' An empty table, as it is once every person is deleted, has no first record to show.
+        If Not Tabela_Agenda.EOF Then
+            Tabela_Agenda.MoveFirst()
+            Atualiza_Campos()
+        End If
         Label15.Enabled = False
 
         OpenFileDialog1.Dispose()   'LiberaReferencias
@@ -268,7 +269,7 @@ Partial Friend Class Form3
         Dim Linha_de_Texto As Object
         Linha_de_Texto = LineInput(FreeNumFile) 'lê uma linha do arquivo texto para a tela
         TextBox1.Text = Linha_de_Texto
-        FileClose(1)
+        FileClose(FreeNumFile)
 
         If Dir(OpenFileDialog1.FileName) = "" Then
             Exit Sub
@@ -309,6 +310,8 @@ AQUI:
         ' SQL literal.
         SQL = "SELECT * FROM Agenda_Eletronica WHERE Nome LIKE '*" & Replace(Resp, "'", "''") & "*' ORDER BY Nome;"
         Pesquisa = Agenda.OpenRecordset(SQL, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Pesquisa.EOF Then Pesquisa.MoveLast() : Pesquisa.MoveFirst()
 
         Msg = SQL & vbCr & vbLf & "Apresentou total de registros = " & Str(Pesquisa.RecordCount)
         Resp2 = MsgBox(Msg, MsgBoxStyle.Information)
@@ -318,9 +321,6 @@ AQUI:
         Limpa_Campos()
 
         Do
-            'É preciso utilizar esta estratégia po que o
-            'Método .MoveLast() não funciona com ODBC/SQL Server
-            'nem com o DAO 3.6 e .NET Framework
             If Pesquisa.AbsolutePosition > -1 Then
                 Atualiza_Campos_Pesquisa_SQL()
                 Msg = Str(Contador + 1) & "º Registro encontrado: " + Pesquisa.Fields("nome").Value
@@ -493,6 +493,8 @@ AQUI:
         'Executa pesquisa pelo primeiro nome para conferência
         SQLNome = "SELECT * FROM Agenda_Eletronica WHERE Nome LIKE'" & Replace(Lista, "'", "''") & "*' ORDER BY Nome;"
         Pesquisa = Agenda.OpenRecordset(SQLNome, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Pesquisa.EOF Then Pesquisa.MoveLast() : Pesquisa.MoveFirst()
 
         'Apresenta qtde de registros no Pesquisa para conferência
         Formato2 = "Presento un total de Nombres = " & Str(Pesquisa.RecordCount)
@@ -567,11 +569,12 @@ AQUI:
         Tabela_Agenda.Fields("EndereçoNoCorreioEletrônico").Value = Mid(Text7.Text, 1, 55)
         Tabela_Agenda.Fields("Cep").Value = Mid(Text9.Text, 1, 55)
         Tabela_Agenda.Fields("Pirulon").Value = Mid(TextBox2.Text, 1, 255)
-        ' If Update raises an error, execution jumps to the end label and the user sees no
-        ' message.
+        ' If Update raises an error, execution jumps to the end label, which tells the user.
         On Error GoTo AQUI
         Tabela_Agenda.Update(1, False)
+        Exit Sub
 AQUI:
+        MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
     End Sub
 
     Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
@@ -584,9 +587,11 @@ AQUI:
             Tabela_Agenda.Delete()
         End If
         ' The recordset advances whether or not the user deleted. Past the last row it steps back
-        ' onto the last one, so Atualiza_Campos always reads a real record.
+        ' onto the last one, so Atualiza_Campos reads a real record while any is left.
         Tabela_Agenda.MoveNext()
         If Tabela_Agenda.EOF() Then
+            ' With the last row deleted there is none to show, and the errors are passed over.
+            On Error Resume Next
             Tabela_Agenda.MoveLast()
         End If
         Label15.Enabled = False

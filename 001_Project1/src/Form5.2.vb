@@ -12,11 +12,11 @@ Partial Public Class form5
 	Public Function PathCorto(ByVal archivo As String) As String
 		Dim longitud As Integer
 		longitud = archivo.Length
-		' The buffer is as long as the input name, and GetShortPathName writes the short form into
-		' it. Any unused room is left as trailing spaces in the string returned.
-		Dim lpszShortPath As String = Space(longitud)
-		Dim i As Integer = GetShortPathName(archivo, lpszShortPath, longitud)
-		Return lpszShortPath.ToString
+		' The buffer has room for the input name and its terminator, and GetShortPathName writes
+		' the short form into it and returns its length, which is all that is returned.
+		Dim lpszShortPath As String = Space(longitud + 1)
+		Dim i As Integer = GetShortPathName(archivo, lpszShortPath, longitud + 1)
+		Return Mid(lpszShortPath, 1, i)
 	End Function
 	Public Sub catende()
 		Try
@@ -250,7 +250,7 @@ errTrueFalse:
 		If Calcula = 17 Or Calcula = 18 Or Calcula = 19 Or Calcula = 20 Or Calcula = 21 Or Calcula = 22 Or Calcula = 23 Or Calcula = 24 Or Calcula = 25 Or Calcula = 26 Or Calcula = 27 Or Calcula = 28 Or Calcula = 29 Then
 			Calcula3 = Calcula
 		Else
-			Calcula3 = Calcula - 30
+			Calcula3 = Calcula Mod 30
 			
 		End If
 		
@@ -312,6 +312,7 @@ errTrueFalse:
 			PictureBox17.Visible = True
 			Label14.Text = "Luna Creciente camino a llena."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
+			Form1.Label1.Text = "Luna Creciente camino a llena."
 		ElseIf Calcula3 = 10 Or Calcula = -10 Then 
 			PictureBox18.Visible = True
 			Label14.Text = "Luna Creciente camino a llena.."
@@ -461,7 +462,7 @@ errTrueFalse:
 		
 		' The saved password ends up in TextBox4 as plain text.
 		TextBox4.Text = CStr(ComLinea)
-		FileClose(1)
+		FileClose(NroArchivo)
 		' Reset runs only when the dialog's FileName names an existing file.
 		If Dir(CMDialog1Open.FileName) = "" Then
 		Else
@@ -488,7 +489,7 @@ errTrueFalse:
 		TextBox8.Visible = False
 	End Sub
 	''' <summary>
-	''' This returns to the moon view. It hides all six calendars, stops both timers, hides Form6,
+	''' This returns to the moon view. It hides all six calendars, stops the hint timers, hides Form6,
 	''' Form3 and frmEdito1, and shows Form7.
 	''' </summary>
 	Private Sub mnuArchivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuArchivo.Click
@@ -508,6 +509,7 @@ errTrueFalse:
 		TextBox8.Visible = False
 		Timer1.Enabled = False
 		Timer2.Enabled = False
+		Timer3.Enabled = False
 		PictureBox3.BorderStyle = BorderStyle.None
 		PictureBox3.BackColor = System.Drawing.Color.White
 		mnuArchivo.BackColor = System.Drawing.Color.White

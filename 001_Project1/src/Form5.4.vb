@@ -6,6 +6,8 @@ Partial Public Class form5
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim ArchNum As Object
         Dim NomPat As Object
+        ' Without a saved secret name there is no way to recover the password.
+        If Dir("olvido.Age") = "" Then Exit Sub
         InVisiblePic()
         Button1.Text = "Escribí tu nombre.."
         TextBox5.Visible = False
@@ -20,8 +22,8 @@ Partial Public Class form5
         FileOpen(ArchNum, NombreArchivo, OpenMode.Input)
         NomPat = LineInput(ArchNum)
         TextBox6.Text = NomPat
-        FileClose(1)
-        If Dir(CMDialog1Open.FileName) = "" Then Exit Sub
+        FileClose(ArchNum)
+        If Dir(NombreArchivo) = "" Then Exit Sub
         CMDialog1Open.Reset()
         TextBox7.Visible = True
         TextBox7.Focus()
@@ -91,6 +93,7 @@ Partial Public Class form5
                     FileClose(1)
                     TextBox5.Focus()
 SalVacio_Renamed:
+                    If Err.Number Then FileClose(1) : MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
                 End If
             Case Else
         End Select

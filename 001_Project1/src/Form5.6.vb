@@ -79,22 +79,19 @@ Partial Public Class form5
         dias = m + m1 + esteDay
         Label4.Text = dias
 
-        ' Sums from 17 to 29 are used as they are. Any other sum is shifted down by 30, so 15
-        ' becomes -15 and 31 becomes 1.
+        ' Sums from 17 to 29 are used as they are. Any other sum is taken modulo 30, so 15 stays
+        ' 15, 31 becomes 1 and 68 becomes 8.
         If dias = 17 Or dias = 18 Or dias = 19 Or dias = 20 Or dias = 21 Or dias = 22 Or dias = 23 Or dias = 24 Or dias = 25 Or dias = 26 Or dias = 27 Or dias = 28 Or dias = 29 Then
             x = dias
 
         Else
-            x = dias - 30
+            x = dias Mod 30
         End If
 
         ' Blue marks the phase result. MonthCalendar4_MouseLeave sets the colour back to black and
         ' clears the text.
         Label6.ForeColor = Color.Blue
-        ' A negative value maps to the same phase as its positive size, so -15 and 15 are both
-        ' full moon, and the example above ends here as "Luna llena". A sum of 60 or more gives an
-        ' x of 30 or above, which no branch covers. Then Label6 keeps its earlier text and Label1
-        ' keeps the month digits written above.
+        ' x runs from 0 to 29, so the example above ends here as "Luna llena".
         If x = 0 Then
             fase = 0
             ' Only the two new-moon branches also update Form3.Label19.
@@ -414,6 +411,8 @@ Partial Public Class form5
         total = "SELECT * FROM Agenda_Eletronica3 WHERE Nome LIKE'" & Replace(q, "'", "''") & "*' ORDER BY Nome;"
         ' A snapshot is a read-only set, and the loop below only reads from it.
         Form1.Pesquisa = Form1.Agenda.OpenRecordset(total, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Form1.Pesquisa.EOF Then Form1.Pesquisa.MoveLast() : Form1.Pesquisa.MoveFirst()
         mens = "Presentó un total de Fechas = " & Str(Form1.Pesquisa.RecordCount)
         num = MsgBox(mens, MsgBoxStyle.Information)
         corre = Form1.Pesquisa.RecordCount

@@ -380,9 +380,8 @@ Partial Public Class Form6
             .InitialDirectory = My.Application.Info.DirectoryPath
             NomeArchivo = "nombre.Age"
         End With
-        ' FileClose(1) below closes this file only when FreeFile returned 1, that is, when no
-        ' other file is open. If nombre.Age is missing, FileOpen in Input mode raises an error.
-        ' Only the first line is read.
+        ' If nombre.Age is missing, FileOpen in Input mode raises an error. Only the first line is
+        ' read.
         a = FreeFile()
 
         NomeArchivo = "nombre.Age"
@@ -391,7 +390,7 @@ Partial Public Class Form6
         b = LineInput(a)
 
         TextBox1.Text = b
-        FileClose(1)
+        FileClose(a)
 
 
         If Dir(OpenFileDialog1.FileName) = "" Then
@@ -431,6 +430,8 @@ Partial Public Class Form6
         psql = "SELECT * FROM Agenda_Eletronica " & "WHERE Nome LIKE " & "'*" & Replace(pbusca_nome, "'", "''") & "*'" & " ORDER BY Nome;"
         'Abre a consulta no objeto Pesquisa.
         Pesquisa = Agenda.OpenRecordset(psql, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Pesquisa.EOF Then Pesquisa.MoveLast() : Pesquisa.MoveFirst()
         sPrompt = psql & Chr(13) & Chr(10) & "Apresentou total de registros = " & Str(Pesquisa.RecordCount)
         resp = MsgBox(sPrompt, MsgBoxStyle.Information)
 
@@ -651,8 +652,8 @@ Partial Public Class Form6
         ' the last row.
         Tabela_Agenda.MoveNext()
         If Tabela_Agenda.EOF Then
-            Tabela_Agenda.MoveLast(0)
             On Error Resume Next
+            Tabela_Agenda.MoveLast(0)
         End If
         If Err.Number Then Exit Sub
 
@@ -766,13 +767,14 @@ Partial Public Class Form6
         ' The default offered is the current month number, for example "3" in March.
         pbusca_Cidade = InputBox("Informe el mes ", "Número del Mes", z)
 
-        ' Cidade is matched as a prefix, so month "1" becomes LIKE '1*' and also matches "10",
-        ' "11" and "12". Quotes in the input are doubled so they stay inside the Jet string
-        ' literal.
-        Psql = "SELECT * FROM Agenda_Eletronica WHERE Cidade LIKE" & "'" & Replace(pbusca_Cidade, "'", "''") & "*' ORDER BY Cidade;"
+        ' Cidade is matched whole, so month "1" does not also match "10", "11" and "12". Quotes in
+        ' the input are doubled so they stay inside the Jet string literal.
+        Psql = "SELECT * FROM Agenda_Eletronica WHERE Cidade =" & "'" & Replace(pbusca_Cidade, "'", "''") & "' ORDER BY Cidade;"
 
         'Abre a consulta no objeto Pesquisa.
         Pesquisa = Agenda.OpenRecordset(Psql, DAO.RecordsetTypeEnum.dbOpenSnapshot)
+        ' A snapshot counts only the rows it has reached, so it is read to its end and back first.
+        If Not Pesquisa.EOF Then Pesquisa.MoveLast() : Pesquisa.MoveFirst()
 
         sPrompt = " Menstruaste este día = " & Str(Pesquisa.RecordCount)
 
@@ -781,7 +783,7 @@ Partial Public Class Form6
         Total = Pesquisa.RecordCount
 
         ' One message is shown per row. The loop stops when pi reaches Total, the RecordCount read
-        ' right after opening. With no rows it shows the not-found message once and exits, because
+        ' once every row was reached. With no rows it shows the not-found message once and exits, because
         ' 0 >= 0.
         Do While True
 
@@ -1214,29 +1216,29 @@ Partial Public Class Form6
                 Me.Text3.Text = "Es una fase de introspección, un momento para escuchar a tu ser interior, a tu cuerpo. Esta fase nivela la expresión interna de las energías intuitivas  con la expresión externa del intelecto. Tendrás la sensación de aceptación y de formar parte de un todo."
                 Me.Text2.Text = "Estas en un momento crucial entre el final de un ciclo y el comienzo de otro nuevo. Veras que tu cuerpo tiene menos energía física , los pechos pesan, el vientre se hincha; y es necesario dormir mas; el mundo real pierde importancia; y es casi imposible concentrarse en pequeños detalles o actividades cotidianas."
                 Form5.TextBox8.Text = "Intenta estimular tu mente de forma activa admirando cuadros y esculturas, leyendo cuentos y leyendas, o bien yendo al teatro. Esta fase te brinda la oportunidad de elegir las fibras con las que tejeras el diseño de tu vida futra: es una etapa para celebrar el ciclo continuo que refleja tu esencia. Practica el siguiente ejercicio: siéntate o recuéstate en una posición cómoda; respira profundamente, y mientras exhalas relaja cualquier tensión muscular que halla surgido como reacción al dolor. Toma conciencia de tu útero y deja que crezca la sensación de calor, piensa en el con amor. Ello reforzara el vinculo de aceptación que lo une a tu mente. Acepta el dolor y no intentes luchar contra él. Después de unos minutos visualiza una cascada de agua cálida que envuelve tu cuerpo de la cabeza a los pies. Respira lenta y profundamente, y cuando exales deja que la calidez calme el dolor y alivie los espasmos musculares."
-            ElseIf Form5.Label14.Text = "Luna llena camino a menguante" Then
-                If Form5.Label3.Text = "Menstruasté Hoy..." Then
-                    invisible()
-                    Me.Text3.Visible = True
-                    Me.Text3.Text = "hecho en visual 10"
-                    Me.Text2.Text = "Tienes ovalos"
-                    Form5.TextBox8.Visible = True
-                    Form5.TextBox8.Text = " shapes..."
+            End If
+        ElseIf Form5.Label14.Text = "Luna llena camino a menguante" Then
+            If Form5.Label3.Text = "Menstruasté Hoy..." Then
+                invisible()
+                Me.Text3.Visible = True
+                Me.Text3.Text = "hecho en visual 10"
+                Me.Text2.Text = "Tienes ovalos"
+                Form5.TextBox8.Visible = True
+                Form5.TextBox8.Text = " shapes..."
 
-                ElseIf Form5.Label3.Text = "Menstruación - Ovulación" Then
-                    invisible()
-                    Me.Text2.Focus()
-                    Form5.TextBox8.Visible = True
+            ElseIf Form5.Label3.Text = "Menstruación - Ovulación" Then
+                invisible()
+                Me.Text2.Focus()
+                Form5.TextBox8.Visible = True
 
-                ElseIf Form5.Label3.Text = "Menstruación - Ovulación" Then
-                    invisible()
-                    Me.Text3.Visible = True
-                    Me.Text3.Text = "Esta etapa es el momento de expresar las energías internas y hacer que tu subconsciente vea la luz del día; es tu oportunidad de asimilar tanto tu claridad interior como las ideas que han surgido en la oscuridad de la fase de la bruja, y de manifestarla en la vida cotidiana, es un periodo de renacimiento pleno de nuevas energías y entusiasmo."
-                    Me.Text2.Text = "Tu cuerpo adquiere gran importancia, se convierte en la expresión y reflejo de la vida; además cuenta con mas vigor y energía, así que necesitas menos horas de reposo. Tu actitud en cuanto al sexo es fresca y radiante, la seguridad en tu físico infunde una joven sensualidad al modo en que te comportas, colmando tus actos sexuales de alegría y amor. Tienes mayor independencia y positividad, te vuelves mentalmente fuerte, analítica y tus pensamientos son claros. Llevas a cabo tu creatividad y tu poder de sociabilización . Es un tiempo de cambios constante en que la energía que irradias fluye hacia la fase de la Madre"
-                    Form5.TextBox8.Text = "Toma conciencia de tu matriz. Sientate en una silla con las manos apoaddas sobre losmuslos , cierra losojoss y relaja elcuerpo. Exala y deja que todas las tensiones salen de tu interior y caen sobre la tierra."
-                    Form5.TextBox8.Visible = True
-                    Form5.TextBox8.Text = "Meditación: Enciende una vela y siéntate frente a una vela. Observa la lux de la llama y siente su calor; deja que los pensamientos del dia se desvanezcan hasta que solo seas consciente de la luz. Cierra los ojos y concéntrate en la imagen de la llama que tienes frente a ti. Siente su luz dentro de tu cuerpo, el modo en que se mueve a trves de tus venas y la exuberante energía que acarrea. Toma conciencia de que a tu alrededor titilan otras luces: se trata de la fuerza vital inherente a todos los seres vivos de la tierra. Cuando estés lista, abre los ojos y observa el fuego de tu vida reflejado en la fulgurante luz de la llama.Palabras clave para enviar tu poesía; Dinamismo, energía, intelecto, brillantez, inspiración, fuego, luz, salud, jubilo, cuerpo, exuberancia, pureza, unicornio, perro de caza, león, toro, cazadora, guerrero, determinación, análisis, confianza en si misma, independencia, fortaleza, actividad, sociabilidad"
-                End If
+            ElseIf Form5.Label3.Text = "Menstruación - Ovulación" Then
+                invisible()
+                Me.Text3.Visible = True
+                Me.Text3.Text = "Esta etapa es el momento de expresar las energías internas y hacer que tu subconsciente vea la luz del día; es tu oportunidad de asimilar tanto tu claridad interior como las ideas que han surgido en la oscuridad de la fase de la bruja, y de manifestarla en la vida cotidiana, es un periodo de renacimiento pleno de nuevas energías y entusiasmo."
+                Me.Text2.Text = "Tu cuerpo adquiere gran importancia, se convierte en la expresión y reflejo de la vida; además cuenta con mas vigor y energía, así que necesitas menos horas de reposo. Tu actitud en cuanto al sexo es fresca y radiante, la seguridad en tu físico infunde una joven sensualidad al modo en que te comportas, colmando tus actos sexuales de alegría y amor. Tienes mayor independencia y positividad, te vuelves mentalmente fuerte, analítica y tus pensamientos son claros. Llevas a cabo tu creatividad y tu poder de sociabilización . Es un tiempo de cambios constante en que la energía que irradias fluye hacia la fase de la Madre"
+                Form5.TextBox8.Text = "Toma conciencia de tu matriz. Sientate en una silla con las manos apoaddas sobre losmuslos , cierra losojoss y relaja elcuerpo. Exala y deja que todas las tensiones salen de tu interior y caen sobre la tierra."
+                Form5.TextBox8.Visible = True
+                Form5.TextBox8.Text = "Meditación: Enciende una vela y siéntate frente a una vela. Observa la lux de la llama y siente su calor; deja que los pensamientos del dia se desvanezcan hasta que solo seas consciente de la luz. Cierra los ojos y concéntrate en la imagen de la llama que tienes frente a ti. Siente su luz dentro de tu cuerpo, el modo en que se mueve a trves de tus venas y la exuberante energía que acarrea. Toma conciencia de que a tu alrededor titilan otras luces: se trata de la fuerza vital inherente a todos los seres vivos de la tierra. Cuando estés lista, abre los ojos y observa el fuego de tu vida reflejado en la fulgurante luz de la llama.Palabras clave para enviar tu poesía; Dinamismo, energía, intelecto, brillantez, inspiración, fuego, luz, salud, jubilo, cuerpo, exuberancia, pureza, unicornio, perro de caza, león, toro, cazadora, guerrero, determinación, análisis, confianza en si misma, independencia, fortaleza, actividad, sociabilidad"
             End If
         ElseIf Form5.Label14.Text = "Luna Menguante" Then
             If Form5.Label3.Text = "Menstruasté Hoy..." Then

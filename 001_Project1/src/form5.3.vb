@@ -108,10 +108,11 @@ Partial Public Class form5
         DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Text = "Marcá tu día de Pacha Mama"
     End Sub
     Private Sub Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Click
-        ' Clicking always leaves this stage checked and clears only the stages listed here.
+        ' Clicking always leaves this stage checked and clears the other stages listed.
         If (Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked) Then
             mnuCirc.Checked = False
             mnuSalir2.Checked = False
+            DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
             TiempoDeEmbarazoToolStripMenuItem.Checked = False
             SiYaNoMestruasMásToolStripMenuItem.Checked = False
@@ -338,6 +339,8 @@ Partial Public Class form5
     Private Sub TextBox3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.Leave
         Dim bbb As Integer
         Dim sum, aaa, Esteimn, Fase As Integer
+        ' With no year typed yet there is nothing to work out.
+        If TextBox3.Text = "" Then Exit Sub
         esteYear = TextBox3.Text
 
         ' Month offset: January to March share 0, then April is 1, rising by one each month to 9
@@ -399,16 +402,15 @@ Partial Public Class form5
         aaa = sum + Esteimn + esteDay
         Label4.Text = aaa
 
-        ' Sums from 17 to 29 are kept as they are. Any other sum has 30 taken off, so 22 stays 22
-        ' and 38 becomes 8, while small sums turn negative, as 3 becomes -27.
+        ' Sums from 17 to 29 are kept as they are. Any other sum is taken modulo 30, so 22 stays 22,
+        ' 38 becomes 8, 68 becomes 8 and 3 stays 3.
         If aaa = 17 Or aaa = 18 Or aaa = 19 Or aaa = 20 Or aaa = 21 Or aaa = 22 Or aaa = 23 Or aaa = 24 Or aaa = 25 Or aaa = 26 Or aaa = 27 Or aaa = 28 Or aaa = 29 Then
             bbb = aaa
         Else
-            bbb = aaa - 30
+            bbb = aaa Mod 30
         End If
 
-        ' A negative value falls in the same band as its size, so -27 is classed like 27. Only the
-        ' two new moon branches also write Form3.Label19 and call invisible().
+        ' Only the two new moon branches also write Form3.Label19 and call invisible().
         If bbb = 0 Then
             Fase = 0
             Form3.Label19.Text = "Luna nueva" 'lo llevo a la etiqueta de la cuarta forma

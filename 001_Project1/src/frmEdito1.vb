@@ -302,7 +302,7 @@ err2:
 			Exit Sub
 		End If
 		
-		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+		Me.Cursor = System.Windows.Forms.Cursors.Default
 		' Setting txtEdit.Text above fires TextChanged, which sets modificado. The flags are reset
 		' afterwards so the preset text does not count as a change.
 		Nuevo = False
@@ -354,9 +354,8 @@ nun:
 		On Error GoTo nun
 		' OLE colours are laid out 0x00BBGGRR, so 255 preselects pure red.
 		CMDialog1Color.Color = ColorTranslator.FromOle(255)
-		CMDialog1Color.ShowDialog()
-		' The dialog result is not read, so the dialog's current Color is applied whichever way it
-		' closes.
+		' A cancelled dialog leaves the colour as it was.
+		If CMDialog1Color.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		txtEdit.BackColor = CMDialog1Color.Color
 		Exit Sub
 nun: 
@@ -382,7 +381,7 @@ nun:
 		Dim keyascii As Object = Me.AccessibleDescription
 		On Error GoTo nun
 		CMDialog1Color.Color = ColorTranslator.FromOle(255)
-		CMDialog1Color.ShowDialog()
+		If CMDialog1Color.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		txtEdit.ForeColor = CMDialog1Color.Color
 		Exit Sub
 nun: 
@@ -551,7 +550,8 @@ nun:
 		
 		With CMDialog1Open
 			.InitialDirectory = My.Application.Info.DirectoryPath
-			.ShowDialog()
+			' A cancelled dialog opens nothing, whatever name it held before.
+			If .ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 			ArchivoNuevo = .FileName
 		End With
 		' Drops the last four characters to strip a three-letter extension, for example
@@ -562,9 +562,9 @@ nun:
 		' Leer desde archivo
 		FileClose(1)
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-		txtEdit.Text = ""
 		ArchivoNuevo = CMDialog1Open.FileName
 		FileOpen(1, ArchivoNuevo, OpenMode.Input)
+		txtEdit.Text = ""
 		' LineInput removes line endings, so CrLf is added back after every line. The loaded text
 		' therefore always ends with CrLf.
 		Do While Not EOF(1)
@@ -580,7 +580,9 @@ nun:
 		
 		Exit Sub
 errl1: 
-		
+		FileClose(1)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
 	End Sub
 	
 	Private Sub subCerrar()
@@ -632,7 +634,9 @@ errl1:
 			CMDialog1Save.Filter = "Arquivos do Oráculo (*.agn)|*.agn|Arquivos de texto(*.txt)|*.txt|Todos os arquivos (*.*)|*.*"
 		End If
 		
-		CMDialog1Save.ShowDialog()
+		' A cancelled dialog writes nothing, and like a failure it keeps abrire from opening a file
+		' over the unsaved text.
+		If CMDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Errore = -1 : Exit Sub
 		' Copies the chosen name into the Open dialog, because subGuardar writes to
 		' CMDialog1Open.FileName.
 		CMDialog1Open.FileName = CMDialog1Save.FileName
@@ -640,14 +644,16 @@ errl1:
 		' Abrir archivo para grabacion
 		ArchivoNuevo = CMDialog1Open.FileName
 		FileOpen(1, ArchivoNuevo, OpenMode.Output)
-		' PrintLine writes a line terminator after the whole text.
-		PrintLine(1, txtEdit.Text)
+		' The text is written as it is: a text read by subAbrir already ends with its line break.
+		Print(1, txtEdit.Text)
 		FileClose(1)
 		Exit Sub
 errl1: 
-		' Any failure, including a cancelled dialog that leaves no file name, makes subAbrir and
-		' subCerrar skip their work until Errore is reset.
+		' Any failure is told, and makes subAbrir and subCerrar skip their work until Errore is
+		' reset.
+		FileClose(1)
 		Errore = -1
+		MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
 	End Sub
 	
 	Private Sub Label9_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label9.MouseLeave

@@ -75,12 +75,15 @@ Namespace DAO
         ' The row that AddNew started and Update has not appended yet.
         Private NewRow As DataRow
         Private fNoMatch As Boolean
+        ' How many rows the cursor has reached, which is what Jet counts until MoveLast.
+        Private Reached As Integer
 
         Friend Sub New(ByVal Db As Database, ByVal Table As DataTable, ByVal Rows As DataRow())
             Me.Db = Db
             Me.Table = Table
             Me.Rows = New List(Of DataRow)(Rows)
             Position = If(Me.Rows.Count > 0, 0, -1)
+            Reached = Math.Min(Me.Rows.Count, 1)
         End Sub
 
         Private ReadOnly Property HasCurrent() As Boolean
@@ -97,6 +100,7 @@ Namespace DAO
             NewRow = Nothing
             Deleted = False
             Position = NewPosition
+            Reached = Math.Max(Reached, Math.Min(Position + 1, Rows.Count))
         End Sub
 
         Public ReadOnly Property Fields(ByVal Name As String) As Field
@@ -166,9 +170,12 @@ Namespace DAO
             End Get
         End Property
 
+        ''' <summary>
+        ''' As in Jet's dynasets and snapshots, the rows reached so far: all of them after MoveLast.
+        ''' </summary>
         Public ReadOnly Property RecordCount() As Integer
             Get
-                Return Rows.Count
+                Return Math.Min(Reached, Rows.Count)
             End Get
         End Property
 

@@ -14,6 +14,10 @@ Public Class EditorTests
         Click(Forms.frmEdito1.Label5)
         Assert.Equal("luna", Forms.frmEdito1.Text)
         Assert.Equal("Luna de miel" & vbCrLf & "luna de hiel" & vbCrLf, Forms.frmEdito1.txtEdit.Text)
+        Forms.frmEdito1.txtEdit.Text = "Luna nueva"
+        Answer("No", "Cancel")
+        Click(Forms.frmEdito1.Label5)
+        Assert.Equal("Luna nueva", Forms.frmEdito1.txtEdit.Text)
     End Sub
 
     <Fact> Sub SavesThePoemAs()
@@ -22,6 +26,14 @@ Public Class EditorTests
         Answer(Path.Combine(Folder, "poema.agn"))
         Click(Forms.frmEdito1.Label2)
         Assert.Equal("Poema de luna", File.ReadAllLines(Path.Combine(Folder, "poema.agn"))(0))
+        Forms.frmEdito1.txtEdit.Text = "Otro poema"
+        Answer("Cancel")
+        Click(Forms.frmEdito1.Label2)
+        Assert.Equal("Poema de luna", File.ReadAllLines(Path.Combine(Folder, "poema.agn"))(0))
+        Directory.CreateDirectory(Path.Combine(Folder, "cuaderno.agn"))
+        Answer(Path.Combine(Folder, "cuaderno.agn"))
+        Click(Forms.frmEdito1.Label2)
+        Assert.Equal("Ha ocurrido un error!", Dialogs.Last())
     End Sub
 
     <Fact> Sub PrintsAndTakesFontAndColours()
@@ -30,6 +42,11 @@ Public Class EditorTests
             .txtEdit.Text = "Poema de luna"
             Assert.Equal("Poema de luna" & Environment.NewLine, Printed(.Label3))
             Click(.Label9)
+            Answer("Cancel", "Cancel")
+            Click(.Label10)
+            Click(.Label11)
+            Assert.NotEqual(Color.Red.ToArgb(), .txtEdit.BackColor.ToArgb())
+            Assert.NotEqual(Color.Red.ToArgb(), .txtEdit.ForeColor.ToArgb())
             Click(.Label10)
             Click(.Label11)
             Assert.Equal(Color.Red.ToArgb(), .txtEdit.BackColor.ToArgb())

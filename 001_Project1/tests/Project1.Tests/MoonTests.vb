@@ -6,6 +6,7 @@ Public Class MoonTests
         With Forms.form5
             Click(.PictureBox2)
             Assert.True(.MonthCalendar4.Visible)
+            Leave(.TextBox3)
             Assert.False(Press(.TextBox1, "a"c))
             Enter(.TextBox1, "32")
             Assert.Equal("Colocá un día del més", Dialogs.Single())
@@ -14,6 +15,11 @@ Public Class MoonTests
             Enter(.TextBox3, "2015")
             Leave(.TextBox3)
             Assert.Equal("Luna Menguante", .Label6.Text)
+            Enter(.TextBox1, "31")
+            Enter(.TextBox2, "12")
+            Enter(.TextBox3, "2022")
+            Leave(.TextBox3)
+            Assert.Equal("Luna Crescient", .Label6.Text)
         End With
     End Sub
 

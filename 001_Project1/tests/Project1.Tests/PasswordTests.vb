@@ -9,10 +9,9 @@ Public Class PasswordTests
             Enter(.TextBox4, "luna1")
             Assert.Equal("luna1", File.ReadAllLines("senha.Age")(0))
             Enter(.TextBox5, "luna1")
-            Leave(.TextBox5)
+            Assert.Same(.TextBox6, .ActiveControl)
             Enter(.TextBox6, "Selene")
             Assert.Equal("Selene", File.ReadAllLines("olvido.Age")(0))
-            Leave(.TextBox6)
             Assert.True(.mnuArchivo.Enabled AndAlso .mnuOp.Enabled AndAlso .PictureBox1.Enabled)
             Assert.True(.PictureBox1.Visible AndAlso .PictureBox10.Visible AndAlso .PictureBox11.Visible)
             Assert.False(.TextBox4.Visible OrElse .TextBox5.Visible OrElse .TextBox6.Visible)
@@ -24,11 +23,10 @@ Public Class PasswordTests
         Forms.Form2.Show()
         With Forms.form5
             Enter(.TextBox5, "sol")
-            Leave(.TextBox5)
             Assert.Equal("Contraseña equivocada...", .Label1.Text)
             Assert.False(.mnuArchivo.Enabled OrElse .PictureBox1.Enabled)
+            .TextBox5.Focus()
             Enter(.TextBox5, "luna1")
-            Leave(.TextBox5)
             Assert.True(.mnuArchivo.Enabled AndAlso .PictureBox1.Visible AndAlso Forms.Form3.Enabled)
         End With
     End Sub
@@ -41,14 +39,22 @@ Public Class PasswordTests
             Click(.Button1)
             Assert.True(.TextBox7.Visible)
             Enter(.TextBox7, "Artemisa")
-            Leave(.TextBox7)
             Assert.Equal("Nombre equivocado...", .Label1.Text)
             Assert.False(.TextBox4.Visible)
+            .TextBox7.Focus()
             Enter(.TextBox7, "Selene")
-            Leave(.TextBox7)
             Assert.True(.TextBox4.Visible)
             Assert.Equal("luna1", .TextBox4.Text)
         End With
+    End Sub
+
+    <Fact> Sub ForgottenPasswordNeedsASavedSecretName()
+        File.WriteAllText("senha.Age", "luna1" & vbCrLf)
+        File.Delete("olvido.Age")
+        Forms.Form2.Show()
+        Click(Forms.form5.Button1)
+        Assert.True(Forms.form5.TextBox5.Visible)
+        Assert.False(Forms.form5.TextBox7.Visible)
     End Sub
 
     <Fact> Sub ChangedPasswordIsSavedAndUnlocks()
@@ -60,9 +66,7 @@ Public Class PasswordTests
             Enter(.TextBox4, "sol22")
             Assert.Equal("sol22", File.ReadAllLines("senha.Age")(0))
             Enter(.TextBox5, "sol22")
-            Leave(.TextBox5)
             Enter(.TextBox6, "Selene")
-            Leave(.TextBox6)
             Assert.True(.mnuArchivo.Enabled AndAlso .PictureBox1.Visible)
         End With
     End Sub

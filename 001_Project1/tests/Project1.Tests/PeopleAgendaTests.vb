@@ -55,9 +55,10 @@ Public Class PeopleAgendaTests
         LogIn()
         SavePerson("Pedro", "15/12/2026 café")
         SavePerson("Pablo", "20/12/2026 cine")
+        SavePerson("Paula", "15/11/2026 yoga")
         Click(Forms.Form3.PictureBox4)
         PickDate(Forms.form5.MonthCalendar3, New Date(2026, 12, 15))
-        Assert.Contains(" 1º Nome ou Dia encontrado: 15/12/2026 café", Dialogs)
+        Assert.Contains(" 2º Nome ou Dia encontrado: 15/12/2026 café", Dialogs)
         Assert.Equal("Pedro", Forms.Form3.Text1.Text)
     End Sub
 
@@ -74,6 +75,27 @@ Public Class PeopleAgendaTests
             Click(.Label13)
             Assert.Equal("", .Text1.Text.Trim())
         End With
+    End Sub
+
+    <Fact> Sub OpensAfterTheLastPersonIsDeleted()
+        LogIn()
+        Click(Forms.form5.PictureBox10)
+        Click(Forms.Form3.Label9)
+        Answer("Yes")
+        Click(Forms.Form3.Label16)
+        Forms.Form3 = Nothing
+        Click(Forms.form5.PictureBox10)
+        Assert.True(Forms.Form3.Visible)
+    End Sub
+
+    <Fact> Sub SaveThatFailsIsTold()
+        LogIn()
+        Click(Forms.form5.PictureBox10)
+        Forms.Form3.Text1.Text = "Pedro"
+        Using Locked As New FileStream(Path.Combine(AppFolder, "Agenda.mdb"), FileMode.Open, FileAccess.Read, FileShare.None)
+            Click(Forms.Form3.Label15)
+        End Using
+        Assert.Equal("Ha ocurrido un error!", Dialogs.Single())
     End Sub
 
     <Fact> Sub PrintsSevenFieldsWithoutPirulon()

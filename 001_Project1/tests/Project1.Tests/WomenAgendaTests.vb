@@ -38,13 +38,15 @@ Public Class WomenAgendaTests
 
     <Fact> Sub EntryDatedOnTheCalendarIsFoundByItsMonth()
         OpenAgenda()
-        Click(Forms.Form6.PictureBox3)
-        PickDate(Forms.form5.MonthCalendar2, New Date(2026, 11, 20))
-        Click(Forms.Form6.Label15)
+        For Each Day As Integer In {20, 27}
+            Click(Forms.Form6.PictureBox3)
+            PickDate(Forms.form5.MonthCalendar2, New Date(2026, 11, Day))
+            Click(Forms.Form6.Label15)
+        Next
         Answer("11")
         Click(Forms.Form6.PictureBox2)
-        Assert.Contains(" Menstruaste este día =  1", Dialogs)
-        Assert.Contains(" 1º Dia encontrado: 11", Dialogs)
+        Assert.Contains(" Menstruaste este día =  2", Dialogs)
+        Assert.Contains(" 2º Dia encontrado: 11", Dialogs)
         Answer("6")
         Click(Forms.Form6.PictureBox2)
         Assert.Equal("El Dia no fué encontrado.", Dialogs.Last())
@@ -53,11 +55,20 @@ Public Class WomenAgendaTests
     <Fact> Sub CalendarFindsTheEntryByItsDate()
         OpenAgenda()
         SaveEntry()
+        SaveEntry()
         Click(Forms.Form6.PictureBox4)
         Assert.True(Forms.form5.MonthCalendar1.Visible)
         PickDate(Forms.form5.MonthCalendar1, Today)
-        Assert.Contains("Apresentou total de Nomes ou Dias =  1", Dialogs)
+        Assert.Contains("Apresentou total de Nomes ou Dias =  2", Dialogs)
         Assert.Equal("Hoy me siento bien", Forms.Form6.TextBox5.Text)
+    End Sub
+
+    <Fact> Sub NewEntryOnAWaningFullMoonTellsItsTexts()
+        OpenAgenda()
+        Forms.form5.Label14.Text = "Luna llena camino a menguante"
+        Click(Forms.form5.mnuCirc)
+        Click(Forms.Form6.PictureBox3)
+        Assert.Equal("hecho en visual 10", Forms.Form6.Text3.Text)
     End Sub
 
     <Fact> Sub PagingStaysOnRealRowsAtBothEnds()
