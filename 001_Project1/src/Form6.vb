@@ -783,8 +783,8 @@ Partial Public Class Form6
         Total = Pesquisa.RecordCount
 
         ' One message is shown per row. The loop stops when pi reaches Total, the RecordCount read
-        ' once every row was reached. With no rows it shows the not-found message once and exits, because
-        ' 0 >= 0.
+        ' once every row was reached. With no rows it shows the not-found message once and exits,
+        ' because 0 >= 0.
         Do While True
 
             If Pesquisa.AbsolutePosition > -1 Then
