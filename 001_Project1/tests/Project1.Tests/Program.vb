@@ -137,7 +137,6 @@ Public MustInherit Class ProgramTest
         File.WriteAllText("olvido.Age", "Selene" & vbCrLf)
         Forms.Form2.Show()
         Enter(Forms.form5.TextBox5, "luna1")
-        Leave(Forms.form5.TextBox5)
     End Sub
 
     Protected Overridable Sub Dispose() Implements IDisposable.Dispose
