@@ -730,7 +730,7 @@ Partial Public Class form5
         Form2.Timer2.Enabled = True
         Dim NomeMusica As String
         Dim MUSICA As Long
-        Dim error_Renamed As Exception
+        Dim err As Exception
         'fecha toda musica
         mciExecute("Close All")
         Call AyudaInvisivle()
@@ -764,7 +764,7 @@ Partial Public Class form5
             ' only to names longer than 13 characters.
             If NomeMusica.Length > 13 Then NomeMusica = PathCorto(NomeMusica)
             MUSICA = mciExecute("Play " & NomeMusica)
-        Catch error_Renamed
+        Catch err
             MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
         End Try
 

@@ -78,7 +78,7 @@ Partial Public Class form5
                     If fCastIng = True Then MsgBox("Colocá tu contraseña...", MsgBoxStyle.Exclamation, "Asi no...") Else MsgBox("Deve inserir uma senha...", MsgBoxStyle.Exclamation, "Asim não...")
                     TextBox4.Focus()
                     TextBox5.Visible = False
-                Else : On Error GoTo SalVacio_Renamed
+                Else : On Error GoTo SalVacio
                     TextBox5.Visible = True
                     TextBox4.BorderStyle = BorderStyle.FixedSingle
                     SaveFileDialog1.FileName = "senha.Age"
@@ -92,7 +92,7 @@ Partial Public Class form5
                     PrintLine(1, TmpString)
                     FileClose(1)
                     TextBox5.Focus()
-SalVacio_Renamed:
+SalVacio:
                     If Err.Number Then FileClose(1) : MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
                 End If
             Case Else

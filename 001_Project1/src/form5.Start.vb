@@ -168,7 +168,7 @@ errTrueFalse:
 		' The cascade only affects child windows if this form is an MDI container.
 		Me.LayoutMdi(System.Windows.Forms.MdiLayout.Cascade)
 		
-		Dim Month_Renamed As Integer
+		Dim Mes As Integer
 		Dim resultado As Integer
 		Dim Year1 As Integer
 		Dim Dias As Integer
@@ -190,32 +190,32 @@ errTrueFalse:
 		Dim dia1 As Date
 		dia1 = Today
 		Year1 = Year(dia1)
-		Month_Renamed = Month(dia1)
+		Mes = Month(dia1)
 		Dias = DateAndTime.Day(dia1)
 		'CALCULO LOS DIAS (LOS SUMO)
-		If Month_Renamed = 1 Then
+		If Mes = 1 Then
 			Días = 0
-		ElseIf Month_Renamed = 2 Then 
+		ElseIf Mes = 2 Then 
 			Días = 0
-		ElseIf Month_Renamed = 3 Then 
+		ElseIf Mes = 3 Then 
 			Días = 0
-		ElseIf Month_Renamed = 4 Then 
+		ElseIf Mes = 4 Then 
 			Días = 1
-		ElseIf Month_Renamed = 5 Then 
+		ElseIf Mes = 5 Then 
 			Días = 2
-		ElseIf Month_Renamed = 6 Then 
+		ElseIf Mes = 6 Then 
 			Días = 3
-		ElseIf Month_Renamed = 7 Then 
+		ElseIf Mes = 7 Then 
 			Días = 4
-		ElseIf Month_Renamed = 8 Then 
+		ElseIf Mes = 8 Then 
 			Días = 5
-		ElseIf Month_Renamed = 9 Then 
+		ElseIf Mes = 9 Then 
 			Días = 6
-		ElseIf Month_Renamed = 10 Then 
+		ElseIf Mes = 10 Then 
 			Días = 7
-		ElseIf Month_Renamed = 11 Then 
+		ElseIf Mes = 11 Then 
 			Días = 8
-		ElseIf Month_Renamed = 12 Then 
+		ElseIf Mes = 12 Then 
 			Días = 9
 		End If
 		'FIN DE LA SUMA

@@ -11,7 +11,7 @@ Friend Class frmEdito1
 	
 	' #### Variables de control para programación del formato de impresión del editor
 	Private ArchivoNuevo As String
-	Private printLine_Renamed As String
+	Private pendingLine As String
 	Private reformattedDoc As String
 	Private docIndex As Short
 	Private lineIndex As Short
@@ -72,12 +72,12 @@ nun:
 	End Sub
 	
 	''' <summary>
-	''' lineIndex must equal the number of characters kept in printLine_Renamed, or Mid trims or
+	''' lineIndex must equal the number of characters kept in pendingLine, or Mid trims or
 	''' pads the output wrongly.
 	''' </summary>
 	Private Sub placeLine()
-		reformattedDoc = reformattedDoc & VB.Mid(printLine_Renamed, 1, lineIndex)
-		printLine_Renamed = ""
+		reformattedDoc = reformattedDoc & VB.Mid(pendingLine, 1, lineIndex)
+		pendingLine = ""
 	End Sub
 	
 	Private Sub reformatDoc()
@@ -89,7 +89,7 @@ nun:
 		docIndex = 1
 		lineIndex = 0
 		length = 0
-		printLine_Renamed = ""
+		pendingLine = ""
 		reformattedDoc = ""
 		' docLength and docIndex are Short, so a text longer than 32767 characters overflows here.
 		docLength = Len(txtEdit.Text)
@@ -100,7 +100,7 @@ nun:
 				' The vbCr stays on its line. The vbLf after it falls into Case Else and starts
 				' the next line, adding its own width.
 				Case vbCr
-					printLine_Renamed = printLine_Renamed & charTest
+					pendingLine = pendingLine & charTest
 					lineIndex = lineIndex + 1
 					placeLine()
 					lineIndex = 0
@@ -116,7 +116,7 @@ nun:
 						lineIndex = 0
 						length = 0
 					Else
-						printLine_Renamed = printLine_Renamed & charTest
+						pendingLine = pendingLine & charTest
 						lineIndex = lineIndex + 1
 						docIndex = docIndex + 1
 					End If
@@ -133,13 +133,13 @@ nun:
 	Private Sub truncateLine()
 		Dim charTest As String
 		Do 
-			charTest = VB.Mid(printLine_Renamed, lineIndex, 1)
+			charTest = VB.Mid(pendingLine, lineIndex, 1)
 			If charTest = " " Then Exit Do
 			lineIndex = lineIndex - 1
 			docIndex = docIndex - 1
 		Loop 
-		printLine_Renamed = VB.Mid(printLine_Renamed, 1, lineIndex)
-		printLine_Renamed = printLine_Renamed & vbCr
+		pendingLine = VB.Mid(pendingLine, 1, lineIndex)
+		pendingLine = pendingLine & vbCr
 		' Counts the appended vbCr so that placeLine's Mid keeps it.
 		lineIndex = lineIndex + 1
 	End Sub
