@@ -247,8 +247,8 @@ Public Class Form1
         inhabilita()
         form5.TextBox8.Visible = False
         Dim excluir
-        Dim xxx = Text1.Text
-        excluir = MsgBox(" Excluir el Nombre " & xxx & " ? ", MsgBoxStyle.YesNo, "Excluir")
+        Dim VarNome = Text1.Text
+        excluir = MsgBox(" Excluir el Nombre " & VarNome & " ? ", MsgBoxStyle.YesNo, "Excluir")
         ' 6 is the Yes result of a YesNo MsgBox.
         If excluir = 6 Then
             Tabela_Agenda.Delete()
@@ -392,7 +392,7 @@ Public Class Form1
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Call invisible()
         Call InVisiblePic()
-        Call AyudaInvisivle()
+        Call AyudaInvisible()
         Label15.Enabled = True
         form5.TextBox8.Visible = False
         form5.MonthCalendar2.Visible = False
@@ -421,7 +421,7 @@ Public Class Form1
     Private Sub PictureBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         Call InVisiblePic()
         Call invisible()
-        Call AyudaInvisivle()
+        Call AyudaInvisible()
         form5.TextBox8.Visible = False
         Label15.Enabled = False
         form5.PictureBox10.Enabled = True

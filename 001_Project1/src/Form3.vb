@@ -645,11 +645,11 @@ AQUI:
         form5.Label13.Visible = False
     End Sub
 
-    Private Sub Label7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.MouseLeave
-        Label17.ForeColor = lb26green
+    Private Sub Label17_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.MouseLeave
+        Label17.ForeColor = clrLinkGreen
     End Sub
 
-    Private Sub Label7_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label17.MouseMove
+    Private Sub Label17_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label17.MouseMove
         Label17.ForeColor = clrLinkHot
     End Sub
 
@@ -721,7 +721,7 @@ AQUI:
         ' Hides the other calendars before showing MonthCalendar3, so only one calendar is visible
         ' on form5 at a time.
         InVisiblePic()
-        AyudaInvisivle()
+        AyudaInvisible()
         form5.PictureBox37.Visible = False
         '*****************************************
         form5.MonthCalendar2.Visible = False

@@ -370,8 +370,8 @@ Partial Public Class Form6
         Tabela_Agenda.MoveFirst()
 
         Label15.Enabled = False
-        Dim a As Object
-        Dim b As Object
+        Dim FreeNumFile As Object
+        Dim Linha_de_Texto As Object
 
 
         OpenFileDialog1.Dispose()
@@ -382,15 +382,15 @@ Partial Public Class Form6
         End With
         ' If nombre.Age is missing, FileOpen in Input mode raises an error. Only the first line is
         ' read.
-        a = FreeFile()
+        FreeNumFile = FreeFile()
 
         NomeArchivo = "nombre.Age"
 
-        FileOpen(a, NomeArchivo, OpenMode.Input)
-        b = LineInput(a)
+        FileOpen(FreeNumFile, NomeArchivo, OpenMode.Input)
+        Linha_de_Texto = LineInput(FreeNumFile)
 
-        TextBox1.Text = b
-        FileClose(a)
+        TextBox1.Text = Linha_de_Texto
+        FileClose(FreeNumFile)
 
 
         If Dir(OpenFileDialog1.FileName) = "" Then
@@ -417,7 +417,7 @@ Partial Public Class Form6
         Dim psql As String
         Dim Total As Short
         Dim pbusca_nome, resp, resp2, sPrompt As String
-        Dim pi As Short
+        Dim Contador As Short
 
 
         If fCastIng Then
@@ -438,15 +438,15 @@ Partial Public Class Form6
         Total = Pesquisa.RecordCount
 
         Limpa_Campos()
-        ' Same stop rule as the month search: the loop stops once pi reaches Total. With Total 0
-        ' it shows "Nome não encontrado." once and exits.
+        ' Same stop rule as the month search: the loop stops once Contador reaches Total. With
+        ' Total 0 it shows "Nome não encontrado." once and exits.
         Do While True = True
 
             If Pesquisa.AbsolutePosition > -1 Then
                 Atualiza_Campos_Pesquisa_SQL()
-                sPrompt = Str(pi + 1) & "º Registro encontrado: " + Pesquisa.Fields("nome").Value
+                sPrompt = Str(Contador + 1) & "º Registro encontrado: " + Pesquisa.Fields("nome").Value
                 resp = MsgBox(sPrompt, MsgBoxStyle.Information)
-                pi = pi + 1
+                Contador = Contador + 1
                 Pesquisa.MoveNext()
             Else
                 Limpa_Campos()
@@ -454,7 +454,7 @@ Partial Public Class Form6
 
             End If
 
-            If pi >= Total Then
+            If Contador >= Total Then
                 Exit Do
             End If
         Loop
@@ -493,7 +493,7 @@ Partial Public Class Form6
         Label19.Visible = True
         Dim Printer As New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
         inhabilita()
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.TextBox8.Visible = False
         Printer.Print(Text1.Text)
         Printer.Print(Text2.Text)
@@ -519,7 +519,7 @@ Partial Public Class Form6
         Form5.PictureBox10.Enabled = True
         inhabilita()
         Tabela_Agenda.MoveLast(0)
-        AyudaInvisivle()
+        AyudaInvisible()
         invisible()
         Form5.TextBox8.Visible = False
         Atualiza_Campos()
@@ -533,7 +533,7 @@ Partial Public Class Form6
         invisible()
         Label15.Enabled = False
         Form5.PictureBox10.Enabled = True
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.TextBox8.Visible = False
         Form5.Label13.Visible = True
         Atualiza_Campos()
@@ -545,7 +545,7 @@ Partial Public Class Form6
         Form5.PictureBox10.Enabled = True
         inhabilita()
         Tabela_Agenda.MoveNext()
-        AyudaInvisivle()
+        AyudaInvisible()
         invisible()
         Form5.TextBox8.Visible = False
         Form5.Label13.Visible = True
@@ -561,7 +561,7 @@ Partial Public Class Form6
 
         inhabilita()
         Tabela_Agenda.MovePrevious()
-        AyudaInvisivle()
+        AyudaInvisible()
         invisible()
         Form5.Label13.Visible = True
         ' The BOF counterpart of the EOF check in Label12_Click.
@@ -593,7 +593,7 @@ Partial Public Class Form6
         ' Empty boxes are stored as a single space (TextBox5 as two spaces), never as an empty
         ' string. A space compares greater than "", so the loaders show it back as a value.
         If Text1.Text = "" Then Text1.Text = " "
-        AyudaInvisivle()
+        AyudaInvisible()
         If Text2.Text = "" Then Text2.Text = " "
         If Text3.Text = "" Then Text3.Text = " "
         If TextBox2.Text = "" Then TextBox2.Text = " "
@@ -636,7 +636,7 @@ Partial Public Class Form6
         Dim nome As Object
 
 
-        AyudaInvisivle()
+        AyudaInvisible()
 
         Label19.Visible = True
         inhabilita()
@@ -678,8 +678,8 @@ Partial Public Class Form6
         Label18.Text = "Guardá tus sentires..."
     End Sub
     Private Sub TextBox1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        Dim c2, c1 As String
-        Dim FileName, a, a3 As Object
+        Dim Titulo, Mensaje As String
+        Dim NumArq, Item As Object
         Dim Key As Short = Asc(eventArgs.KeyChar)
         'AE: Acentos y eñes.
         eventArgs.KeyChar = Chr(Key)
@@ -696,31 +696,31 @@ Partial Public Class Form6
                 ' selects which message text is shown.
                 If TextBox1.Text = "" Then
                     If fCastIng Then
-                        c1 = "Colocá tu nombre..."
-                        c2 = "Por favor..."
+                        Mensaje = "Colocá tu nombre..."
+                        Titulo = "Por favor..."
                     Else
-                        c1 = "Deve inserirteu nome..."
-                        c2 = "Asim não..."
+                        Mensaje = "Deve inserirteu nome..."
+                        Titulo = "Asim não..."
                     End If
-                    MsgBox(c1, MsgBoxStyle.Exclamation, c2)
+                    MsgBox(Mensaje, MsgBoxStyle.Exclamation, Titulo)
                     TextBox1.Focus()
                 Else
                     Form5.Label1.Visible = True
                     TextBox1.BorderStyle = BorderStyle.None
                     SaveFileDialog2.FileName = "nombre.Age"
                     SaveFileDialog2.Filter = "Archivos de Agenda (nombre.Age)|nombre.Age"
-                    a3 = TextBox1.Text
+                    Item = TextBox1.Text
                     ' Channel 1 is closed first so that FreeFile returns 1. The PrintLine and
-                    ' FileClose below address the file by 1, not by FileName.
+                    ' FileClose below address the file by 1, not by NumArq.
                     FileClose(1)
-                    FileName = FreeFile()
+                    NumArq = FreeFile()
                     ' "nombre.Age" has no folder, so it resolves against the current directory,
                     ' not the application folder used for Mujer.mdb.
                     NomeArchivo = SaveFileDialog2.FileName
                     ' Output mode replaces the whole file. It keeps just the one line that
                     ' Form6_Load reads back with LineInput.
-                    FileOpen(FileName, NomeArchivo, OpenMode.Output)
-                    PrintLine(1, a3)
+                    FileOpen(NumArq, NomeArchivo, OpenMode.Output)
+                    PrintLine(1, Item)
                     FileClose(1)
                     Label8.Text = "Hola, todo lo mejor para vos "
                     Form5.MainMenu1.Focus()
@@ -750,17 +750,17 @@ Partial Public Class Form6
         Dim Total As Short
         Dim pbusca_Cidade As String
         Dim resp, resp2, sPrompt As String
-        Dim pi As Short
+        Dim Contador As Short
         i = DateAndTime.Month(Today)
 
         Label19.Visible = True
         invisible()
         InVisiblePic()
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.TextBox8.Visible = False
         inhabilita()
 
-        pi = 0
+        Contador = 0
 
         Dim z As String
         z = i
@@ -782,23 +782,23 @@ Partial Public Class Form6
 
         Total = Pesquisa.RecordCount
 
-        ' One message is shown per row. The loop stops when pi reaches Total, the RecordCount read
-        ' once every row was reached. With no rows it shows the not-found message once and exits,
-        ' because 0 >= 0.
+        ' One message is shown per row. The loop stops when Contador reaches Total, the RecordCount
+        ' read once every row was reached. With no rows it shows the not-found message once and
+        ' exits, because 0 >= 0.
         Do While True
 
             If Pesquisa.AbsolutePosition > -1 Then
                 Atualiza_Campo_Pesquisa_SQL()
-                sPrompt = Str(pi + 1) & "º Dia encontrado: " + Pesquisa.Fields("Cidade").Value
+                sPrompt = Str(Contador + 1) & "º Dia encontrado: " + Pesquisa.Fields("Cidade").Value
                 resp = MsgBox(sPrompt, MsgBoxStyle.Information)
-                pi = pi + 1
+                Contador = Contador + 1
                 Pesquisa.MoveNext()
             Else
                 resp = MsgBox("El Dia no fué encontrado.", MsgBoxStyle.Information)
 
             End If
 
-            If pi >= Total Then Exit Do
+            If Contador >= Total Then Exit Do
         Loop
         Label15.Enabled = False
         Form5.PictureBox10.Enabled = True
@@ -1037,7 +1037,7 @@ Partial Public Class Form6
     End Sub
 
     Private Sub Label19_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label19.MouseLeave
-        Label19.ForeColor = lb26green
+        Label19.ForeColor = clrLinkGreen
     End Sub
 
     Private Sub Label19_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label19.MouseMove
@@ -1053,28 +1053,28 @@ Partial Public Class Form6
     ''' pending AddNew that Label15_Click commits.
     ''' </summary>
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        Form5.ToolStripMenuItem1.Checked = False
+        Form5.DinámicoToolStripMenuItem.Checked = False
         InVisiblePic()
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.MonthCalendar2.BringToFront()
         Form5.MonthCalendar2.Visible = True
         Form5.MonthCalendar1.Visible = False
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.MonthCalendar3.Visible = False
         Form5.MonthCalendar4.Visible = False
         Form5.MonthCalendar5.Visible = False
         Form5.MonthCalendar6.Visible = False
         Form5.mnuCirc.Checked = False
-        Form5.mnuSalir2.Checked = False
+        Form5.DíasDeMenstruaciónToolStripMenuItem.Checked = False
         Form5.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
         Form5.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
         Form5.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
         Form5.TiempoDeEmbarazoToolStripMenuItem.Checked = False
         Form5.SiYaNoMestruasMásToolStripMenuItem.Checked = False
-        Form5.ToolStripMenuItem1.Checked = False
-        Form5.ToolStripMenuItem2.Checked = False
+        Form5.DinámicoToolStripMenuItem.Checked = False
+        Form5.SociableToolStripMenuItem.Checked = False
         Form5.NuloToolStripMenuItem.Checked = False
-        Form5.mnuEsp.Checked = False
+        Form5.BajoToolStripMenuItem.Checked = False
         Form5.TranquilidadToolStripMenuItem.Checked = False
         Form5.ArmoniaToolStripMenuItem.Checked = False
         Form5.EnfadoToolStripMenuItem.Checked = False
@@ -1119,7 +1119,7 @@ Partial Public Class Form6
         Form5.Timer3.Enabled = False
         Form5.PictureBox3.BorderStyle = BorderStyle.None
         Form5.PictureBox3.BackColor = Color.White
-        Form5.mnuArchivo.BackColor = Color.White
+        Form5.mnuCiclo.BackColor = Color.White
         Form5.mnuOp.BackColor = Color.White
         Form5.Button1.Visible = False
         Form5.TextBox1.Visible = False
@@ -1281,7 +1281,7 @@ NaoVisivel:
         Label19.Visible = False
         inhabilita()
         InVisiblePic()
-        AyudaInvisivle()
+        AyudaInvisible()
         Form5.MonthCalendar2.Visible = False
         Form5.MonthCalendar3.Visible = False
         Form5.MonthCalendar4.Visible = False
@@ -1290,7 +1290,7 @@ NaoVisivel:
         Label15.Enabled = False
         Form5.PictureBox10.Enabled = True
         Tabela_Agenda.MoveLast(0)
-        AyudaInvisivle()
+        AyudaInvisible()
         Atualiza_Campos()
         Form5.MonthCalendar1.Visible = True
         Form5.MonthCalendar1.BringToFront()

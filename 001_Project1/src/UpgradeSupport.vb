@@ -19,7 +19,7 @@ Module UpgradeSupport
     ' colour of the green links.
     Public clrLinkHot As Color = Color.Red
     Public clrLinkInactive As Color = Color.Black
-    Public lb26green As Color = Color.Green
+    Public clrLinkGreen As Color = Color.Green
 
     ''' <summary>
     ''' Hides form5's marks, the "control group box", and Label13 ("Limpiá los datos").
@@ -41,7 +41,7 @@ Module UpgradeSupport
     ''' <summary>
     ''' Hides form5's help texts, which Label19_Click ("Ayuda") shows.
     ''' </summary>
-    Public Sub AyudaInvisivle()
+    Public Sub AyudaInvisible()
         form5.Label20.Visible = False
         form5.Label21.Visible = False
         form5.Label22.Visible = False

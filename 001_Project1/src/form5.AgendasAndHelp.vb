@@ -150,10 +150,10 @@ Partial Public Class form5
         Dim err As Exception
         ' Closing every MCI device first stops the other agenda's track, so two tracks never play
         ' at once.
-        Dim fMusicStart As String = "Close All"
+        Dim cmd As String = "Close All"
         mciExecute _
-            (fMusicStart)
-        AyudaInvisivle()
+            (cmd)
+        AyudaInvisible()
         PictureBox37.Visible = True
         BordeStyl()
         PictureBox10.BorderStyle = BorderStyle.Fixed3D
@@ -245,9 +245,9 @@ Partial Public Class form5
 
             ' The name goes into the MCI command string unquoted, so a space in it would split the
             ' command into separate words.
-            fMusicStart = "Play " & nomemusica
+            cmd = "Play " & nomemusica
 
-            retorno = mciExecute(fMusicStart)
+            retorno = mciExecute(cmd)
 
         Catch err
 
@@ -265,10 +265,10 @@ Partial Public Class form5
         Dim nomemusica As String
         Dim retorno As Long
         Dim err As Exception
-        Dim fMusicStart As String = "Close All"
+        Dim cmd As String = "Close All"
         mciExecute _
-            (fMusicStart)
-        AyudaInvisivle()
+            (cmd)
+        AyudaInvisible()
         BordeStyl()
         PictureBox11.BorderStyle = BorderStyle.Fixed3D
         PictureBox37.Visible = True
@@ -331,9 +331,9 @@ Partial Public Class form5
                 nomemusica = PathCorto(nomemusica)
             End If
 
-            fMusicStart = "Play " & nomemusica
+            cmd = "Play " & nomemusica
 
-            retorno = mciExecute(fMusicStart)
+            retorno = mciExecute(cmd)
 
         Catch err
 
@@ -349,7 +349,7 @@ Partial Public Class form5
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Form2.Timer2.Enabled = True
         mciExecute("Close All")
-        AyudaInvisivle()
+        AyudaInvisible()
         BordeStyl()
         PictureBox37.Visible = True
         Label19.Visible = True

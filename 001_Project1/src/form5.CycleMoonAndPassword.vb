@@ -8,7 +8,7 @@ Partial Public Class form5
         Label1.Text = ""
         Form6.Label19.Text = ""
         Form6.PictureBox1.Visible = True
-        AyudaInvisivle()
+        AyudaInvisible()
     End Sub
     ''' <summary>
     ''' Hovering hides Form6.PictureBox1, and MouseLeave shows it again.
@@ -19,13 +19,13 @@ Partial Public Class form5
         Label12.Text = ""
         Label12.Visible = True
         Form6.PictureBox1.Visible = False
-        AyudaInvisivle()
+        AyudaInvisible()
     End Sub
     Private Sub mnuCirc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuCirc.Click
         ' If the click left mnuCirc checked, the other cycle stages are cleared. If it left it
         ' unchecked, it is checked again, so a clicked stage always stays marked.
         If mnuCirc.Checked = True Then
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
@@ -34,7 +34,7 @@ Partial Public Class form5
         Else
             mnuCirc.Checked = True
         End If
-        mnuArchivo.Visible = True
+        mnuCiclo.Visible = True
         Label3.Visible = True
         Label3.Text = "Menstruasté Hoy..."
         MonthCalendar1.ShowTodayCircle = True
@@ -51,19 +51,19 @@ Partial Public Class form5
         Label3.Visible = False
         mnuCirc.Text = "Hoy menstrué... Click si fué hoy"
     End Sub
-    Private Sub mnuSalir2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSalir2.MouseLeave
-        mnuSalir2.Text = "Días de Menstruación "
+    Private Sub DíasDeMenstruaciónToolStripMenuItem_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DíasDeMenstruaciónToolStripMenuItem.MouseLeave
+        DíasDeMenstruaciónToolStripMenuItem.Text = "Días de Menstruación "
     End Sub
-    Private Sub mnuSalir2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles mnuSalir2.MouseMove
+    Private Sub DíasDeMenstruaciónToolStripMenuItem_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DíasDeMenstruaciónToolStripMenuItem.MouseMove
         Label3.Visible = False
-        mnuSalir2.Text = " Click si estas en los días de la bruja"
+        DíasDeMenstruaciónToolStripMenuItem.Text = " Click si estas en los días de la bruja"
     End Sub
     'OP; días de interés
     Private Sub DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Click
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked) Then
             mnuCirc.Checked = False
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
             TiempoDeEmbarazoToolStripMenuItem.Checked = False
@@ -87,7 +87,7 @@ Partial Public Class form5
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked) Then
             mnuCirc.Checked = False
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
             TiempoDeEmbarazoToolStripMenuItem.Checked = False
@@ -111,7 +111,7 @@ Partial Public Class form5
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked) Then
             mnuCirc.Checked = False
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
             TiempoDeEmbarazoToolStripMenuItem.Checked = False
@@ -142,7 +142,7 @@ Partial Public Class form5
         cmd = "Close All"
         mciExecute(cmd)
 
-        AyudaInvisivle()
+        AyudaInvisible()
         BordeStyl()
         PictureBox2.BorderStyle = BorderStyle.Fixed3D
         Form6.CheckBox1.Checked = False
@@ -171,7 +171,7 @@ Partial Public Class form5
         Timer2.Enabled = False
         PictureBox3.BorderStyle = BorderStyle.None
         PictureBox3.BackColor = Color.White
-        mnuArchivo.BackColor = Color.White
+        mnuCiclo.BackColor = Color.White
         mnuOp.BackColor = Color.White
         Try
             Cancion = "Dulce.mp3"
@@ -452,7 +452,7 @@ Partial Public Class form5
         cmd = "Close All"
         mciExecute(cmd)
 
-        AyudaInvisivle()
+        AyudaInvisible()
         BordeStyl()
         PictureBox5.BorderStyle = BorderStyle.Fixed3D
         PictureBox37.Visible = False
@@ -461,24 +461,24 @@ Partial Public Class form5
         MonthCalendar2.Visible = False
 
         cmd = "open"
-        Dim statusB As String
-        statusB = "Oráculo.exe"
+        Dim programa As String
+        programa = "Oráculo.exe"
         ' This starts Oráculo.exe as a separate process through the shell "open" verb. The name
         ' has no folder and no directory is passed, so it is found from the current directory. The
         ' 1 asks for a normal window.
-        ShellExecute(Me.Handle.ToInt32, cmd, statusB, vbNullString, vbNullString, 1)
+        ShellExecute(Me.Handle.ToInt32, cmd, programa, vbNullString, vbNullString, 1)
         Timer1.Enabled = False
         PictureBox3.BorderStyle = BorderStyle.None
         PictureBox3.BackColor = Color.White
-        mnuArchivo.BackColor = Color.White
+        mnuCiclo.BackColor = Color.White
         mnuOp.BackColor = Color.White
     End Sub
     'mouse
-    Private Sub mnuArchivo_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuArchivo.MouseLeave
+    Private Sub mnuCiclo_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuCiclo.MouseLeave
         Label12.Text = ""
         Label12.Visible = False
     End Sub
-    Private Sub mnuArchivo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles mnuArchivo.MouseMove
+    Private Sub mnuCiclo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles mnuCiclo.MouseMove
         ' While Form6 is visible, only Label1 is cleared and no hint is shown.
         If Form6.Visible = True Then
             Label1.Text = ""
@@ -556,7 +556,7 @@ Partial Public Class form5
             TextBox7.Visible = False
             Button1.Visible = False
             Timer1.Enabled = True
-            mnuArchivo.Enabled = True
+            mnuCiclo.Enabled = True
             PictureBox5.Enabled = True
             mnuOp.Enabled = True
             PictureBox1.Enabled = True
@@ -577,15 +577,15 @@ Partial Public Class form5
             Label1.Text = "Contraseña equivocada..."
         End If
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        ' Mood items follow the same rule: the clicked one stays checked, and ToolStripMenuItem2,
-        ' mnuEsp and NuloToolStripMenuItem are cleared.
-        If (ToolStripMenuItem1.Checked) Then
-            ToolStripMenuItem2.Checked = False
-            mnuEsp.Checked = False
+    Private Sub DinámicoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DinámicoToolStripMenuItem.Click
+        ' Mood items follow the same rule: the clicked one stays checked, and
+        ' SociableToolStripMenuItem, BajoToolStripMenuItem and NuloToolStripMenuItem are cleared.
+        If (DinámicoToolStripMenuItem.Checked) Then
+            SociableToolStripMenuItem.Checked = False
+            BajoToolStripMenuItem.Checked = False
             NuloToolStripMenuItem.Checked = False
         Else
-            ToolStripMenuItem1.Checked = True
+            DinámicoToolStripMenuItem.Checked = True
         End If
         Label2.Visible = True
         Label2.Text = "Estas Dinámica"
@@ -618,18 +618,18 @@ Partial Public Class form5
                     ' the file is written as olvido.Age relative to the current working directory.
                     SaveFileDialog1.FileName = "olvido.Age"
                     SaveFileDialog1.Filter = "Archivos de Agenda (olvido.Age)|olvido.Age"
-                    Dim pp, Fnum
-                    pp = TextBox6.Text
+                    Dim TmpString, ArchNum
+                    TmpString = TextBox6.Text
                     Dim mm(0) As Integer
                     mm(0) = 1
                     ' This closes file number 1 in case an earlier write left it open.
                     FileClose(mm)
-                    Fnum = FreeFile()
+                    ArchNum = FreeFile()
                     NombreArchivo = SaveFileDialog1.FileName
                     ' Output mode replaces any existing file, so only the latest secret name is
                     ' kept.
-                    FileOpen(Fnum, NombreArchivo, OpenMode.Output)
-                    PrintLine(1, pp)
+                    FileOpen(ArchNum, NombreArchivo, OpenMode.Output)
+                    PrintLine(1, TmpString)
                     FileClose(mm)
                     ' Exit Sub returns before the key handling at the end of the method.
                     Label1.Focus()

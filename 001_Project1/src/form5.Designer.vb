@@ -17,20 +17,20 @@ Partial Class form5
         Me.Label19 = New System.Windows.Forms.Label
         Me.MonthCalendar5 = New System.Windows.Forms.MonthCalendar
         Me.MainMenu1 = New System.Windows.Forms.MenuStrip
-        Me.mnuArchivo = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuCiclo = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuCirc = New System.Windows.Forms.ToolStripMenuItem
         Me.sep = New System.Windows.Forms.ToolStripSeparator
-        Me.mnuSalir2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DíasDeMenstruaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TiempoDeEmbarazoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SiYaNoMestruasMásToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuOp = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuid = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuEsp = New System.Windows.Forms.ToolStripMenuItem
+        Me.NivelDeEnergiaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DinámicoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SociableToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BajoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NuloToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.sep2 = New System.Windows.Forms.ToolStripSeparator
         Me.EmocionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -271,21 +271,21 @@ Partial Class form5
         '
         'MainMenu1
         '
-        Me.MainMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuArchivo, Me.mnuOp})
+        Me.MainMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCiclo, Me.mnuOp})
         Me.MainMenu1.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu1.Name = "MainMenu1"
         Me.MainMenu1.Size = New System.Drawing.Size(206, 24)
         Me.MainMenu1.TabIndex = 1
         '
-        'mnuArchivo
+        'mnuCiclo
         '
-        Me.mnuArchivo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCirc, Me.sep, Me.mnuSalir2, Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem, Me.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem, Me.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem, Me.TiempoDeEmbarazoToolStripMenuItem, Me.SiYaNoMestruasMásToolStripMenuItem})
-        Me.mnuArchivo.Enabled = False
-        Me.mnuArchivo.Font = New System.Drawing.Font("Perpetua", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mnuArchivo.MergeAction = System.Windows.Forms.MergeAction.Remove
-        Me.mnuArchivo.Name = "mnuArchivo"
-        Me.mnuArchivo.Size = New System.Drawing.Size(101, 20)
-        Me.mnuArchivo.Text = "Ciclo Menstrual"
+        Me.mnuCiclo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCirc, Me.sep, Me.DíasDeMenstruaciónToolStripMenuItem, Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem, Me.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem, Me.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem, Me.TiempoDeEmbarazoToolStripMenuItem, Me.SiYaNoMestruasMásToolStripMenuItem})
+        Me.mnuCiclo.Enabled = False
+        Me.mnuCiclo.Font = New System.Drawing.Font("Perpetua", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mnuCiclo.MergeAction = System.Windows.Forms.MergeAction.Remove
+        Me.mnuCiclo.Name = "mnuCiclo"
+        Me.mnuCiclo.Size = New System.Drawing.Size(101, 20)
+        Me.mnuCiclo.Text = "Ciclo Menstrual"
         '
         'mnuCirc
         '
@@ -301,12 +301,12 @@ Partial Class form5
         Me.sep.Name = "sep"
         Me.sep.Size = New System.Drawing.Size(292, 6)
         '
-        'mnuSalir2
+        'DíasDeMenstruaciónToolStripMenuItem
         '
-        Me.mnuSalir2.CheckOnClick = True
-        Me.mnuSalir2.Name = "mnuSalir2"
-        Me.mnuSalir2.Size = New System.Drawing.Size(295, 22)
-        Me.mnuSalir2.Text = "Días de Menstruación"
+        Me.DíasDeMenstruaciónToolStripMenuItem.CheckOnClick = True
+        Me.DíasDeMenstruaciónToolStripMenuItem.Name = "DíasDeMenstruaciónToolStripMenuItem"
+        Me.DíasDeMenstruaciónToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.DíasDeMenstruaciónToolStripMenuItem.Text = "Días de Menstruación"
         '
         'DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem
         '
@@ -345,7 +345,7 @@ Partial Class form5
         '
         'mnuOp
         '
-        Me.mnuOp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuid, Me.sep2, Me.EmocionesToolStripMenuItem, Me.SaludToolStripMenuItem, Me.SexualidadToolStripMenuItem, Me.DiarioDeSueñosToolStripMenuItem, Me.ManifestacionesExternasToolStripMenuItem})
+        Me.mnuOp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NivelDeEnergiaToolStripMenuItem, Me.sep2, Me.EmocionesToolStripMenuItem, Me.SaludToolStripMenuItem, Me.SexualidadToolStripMenuItem, Me.DiarioDeSueñosToolStripMenuItem, Me.ManifestacionesExternasToolStripMenuItem})
         Me.mnuOp.Enabled = False
         Me.mnuOp.Font = New System.Drawing.Font("Perpetua", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.mnuOp.MergeAction = System.Windows.Forms.MergeAction.Remove
@@ -353,33 +353,33 @@ Partial Class form5
         Me.mnuOp.Size = New System.Drawing.Size(77, 20)
         Me.mnuOp.Text = "Cómo estás "
         '
-        'mnuid
+        'NivelDeEnergiaToolStripMenuItem
         '
-        Me.mnuid.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.mnuEsp, Me.NuloToolStripMenuItem})
-        Me.mnuid.Name = "mnuid"
-        Me.mnuid.Size = New System.Drawing.Size(203, 22)
-        Me.mnuid.Text = "Nivel de Energia"
+        Me.NivelDeEnergiaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DinámicoToolStripMenuItem, Me.SociableToolStripMenuItem, Me.BajoToolStripMenuItem, Me.NuloToolStripMenuItem})
+        Me.NivelDeEnergiaToolStripMenuItem.Name = "NivelDeEnergiaToolStripMenuItem"
+        Me.NivelDeEnergiaToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
+        Me.NivelDeEnergiaToolStripMenuItem.Text = "Nivel de Energia"
         '
-        'ToolStripMenuItem1
+        'DinámicoToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.CheckOnClick = True
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(125, 22)
-        Me.ToolStripMenuItem1.Text = "Dinámico"
+        Me.DinámicoToolStripMenuItem.CheckOnClick = True
+        Me.DinámicoToolStripMenuItem.Name = "DinámicoToolStripMenuItem"
+        Me.DinámicoToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
+        Me.DinámicoToolStripMenuItem.Text = "Dinámico"
         '
-        'ToolStripMenuItem2
+        'SociableToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.CheckOnClick = True
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(125, 22)
-        Me.ToolStripMenuItem2.Text = "Sociable"
+        Me.SociableToolStripMenuItem.CheckOnClick = True
+        Me.SociableToolStripMenuItem.Name = "SociableToolStripMenuItem"
+        Me.SociableToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
+        Me.SociableToolStripMenuItem.Text = "Sociable"
         '
-        'mnuEsp
+        'BajoToolStripMenuItem
         '
-        Me.mnuEsp.CheckOnClick = True
-        Me.mnuEsp.Name = "mnuEsp"
-        Me.mnuEsp.Size = New System.Drawing.Size(125, 22)
-        Me.mnuEsp.Text = "Bajo"
+        Me.BajoToolStripMenuItem.CheckOnClick = True
+        Me.BajoToolStripMenuItem.Name = "BajoToolStripMenuItem"
+        Me.BajoToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
+        Me.BajoToolStripMenuItem.Text = "Bajo"
         '
         'NuloToolStripMenuItem
         '

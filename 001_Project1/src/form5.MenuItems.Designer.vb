@@ -1,8 +1,8 @@
 Partial Class form5
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents DinámicoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents SociableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -133,7 +133,7 @@ Partial Public Class form5
 
         Label1.Top = 20
         Label1.Text = "Si querés anotá tu Ciclo Menstrual y tu estado de ánimo en 'Como estas ?'"
-        mnuArchivo.BackColor = System.Drawing.Color.PeachPuff
+        mnuCiclo.BackColor = System.Drawing.Color.PeachPuff
         mnuOp.BackColor = System.Drawing.Color.PeachPuff
         PictureBox3.Visible = False
         PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
@@ -150,7 +150,7 @@ Partial Public Class form5
     Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
 
         Label1.Text = "Despues mira los reultados haciendo Click en el Icono de  abajo..."
-        mnuArchivo.BackColor = System.Drawing.Color.White
+        mnuCiclo.BackColor = System.Drawing.Color.White
         mnuOp.BackColor = System.Drawing.Color.White
         PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         PictureBox3.BackColor = System.Drawing.Color.HotPink
@@ -171,7 +171,7 @@ Partial Public Class form5
         Timer1.Enabled = False
         Timer2.Enabled = False
         Timer3.Enabled = False
-        Call AyudaInvisivle()
+        Call AyudaInvisible()
         MonthCalendar1.Visible = False
         MonthCalendar2.Visible = False
         MonthCalendar3.Visible = False
@@ -182,7 +182,7 @@ Partial Public Class form5
         Call InVisiblePic()
         PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
         PictureBox3.BackColor = System.Drawing.Color.White
-        mnuArchivo.BackColor = System.Drawing.Color.White
+        mnuCiclo.BackColor = System.Drawing.Color.White
         mnuOp.BackColor = System.Drawing.Color.White
         Form6.Visible = False
         Form3.Visible = False
@@ -489,18 +489,18 @@ Partial Public Class form5
 
         End If
 
-        ToolStripMenuItem1.Checked = False
+        DinámicoToolStripMenuItem.Checked = False
         mnuCirc.Checked = False
-        mnuSalir2.Checked = False
+        DíasDeMenstruaciónToolStripMenuItem.Checked = False
         DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
         DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
         Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
         TiempoDeEmbarazoToolStripMenuItem.Checked = False
         SiYaNoMestruasMásToolStripMenuItem.Checked = False
-        ToolStripMenuItem1.Checked = False
-        ToolStripMenuItem2.Checked = False
+        DinámicoToolStripMenuItem.Checked = False
+        SociableToolStripMenuItem.Checked = False
         NuloToolStripMenuItem.Checked = False
-        mnuEsp.Checked = False
+        BajoToolStripMenuItem.Checked = False
         TranquilidadToolStripMenuItem.Checked = False
         ArmoniaToolStripMenuItem.Checked = False
         EnfadoToolStripMenuItem.Checked = False
@@ -552,7 +552,7 @@ Partial Public Class form5
         PictureBox37.Visible = False
         Call InVisiblePic()
         Call invisible()
-        Call AyudaInvisivle()
+        Call AyudaInvisible()
 
 
         PictureBox2.Visible = False
@@ -568,7 +568,7 @@ Partial Public Class form5
         Timer1.Enabled = False
         Timer2.Enabled = False
         Timer3.Enabled = False
-        mnuArchivo.Enabled = False
+        mnuCiclo.Enabled = False
         mnuOp.Enabled = False
         Label1.Top = 20
         Label1.Text = "Anotá una contraseña, y ENTER"
@@ -648,7 +648,7 @@ Partial Public Class form5
     Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer3.Tick
         Label1.Top = 20
         Label1.Text = "Si querés anotá tu Ciclo Menstrual y tu estado de ánimo en 'Como estas ?'"
-        mnuArchivo.BackColor = System.Drawing.Color.PeachPuff
+        mnuCiclo.BackColor = System.Drawing.Color.PeachPuff
         mnuOp.BackColor = System.Drawing.Color.PeachPuff
         PictureBox3.Visible = False
         PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
@@ -733,7 +733,7 @@ Partial Public Class form5
         Dim err As Exception
         'fecha toda musica
         mciExecute("Close All")
-        Call AyudaInvisivle()
+        Call AyudaInvisible()
         Call BordeStyl()
         PictureBox4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         PictureBox37.Visible = True

@@ -108,7 +108,7 @@ SalVacio:
         TextBox7.Visible = False
         Button1.Visible = False
         Timer1.Enabled = True
-        mnuArchivo.Enabled = True
+        mnuCiclo.Enabled = True
         PictureBox5.Enabled = True
         mnuOp.Enabled = True
         PictureBox1.Enabled = True
@@ -173,23 +173,23 @@ SalVacio:
     Private Sub TextBox2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox2.MouseMove
         Label6.Text = "Colocá el Mes (Ej.: 8) Enter"
     End Sub
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        If ToolStripMenuItem2.Checked = True Then
-            ToolStripMenuItem1.Checked = False
-            mnuEsp.Checked = False
+    Private Sub SociableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SociableToolStripMenuItem.Click
+        If SociableToolStripMenuItem.Checked = True Then
+            DinámicoToolStripMenuItem.Checked = False
+            BajoToolStripMenuItem.Checked = False
             NuloToolStripMenuItem.Checked = False
-        Else : ToolStripMenuItem2.Checked = True
+        Else : SociableToolStripMenuItem.Checked = True
         End If
         Label2.Visible = True
         Label2.Text = "Estas sociable"
         Label13.Visible = True
     End Sub
-    Private Sub mnuEsp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEsp.Click
-        If mnuEsp.Checked = True Then
-            ToolStripMenuItem2.Checked = False
-            ToolStripMenuItem1.Checked = False
+    Private Sub BajoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BajoToolStripMenuItem.Click
+        If BajoToolStripMenuItem.Checked = True Then
+            SociableToolStripMenuItem.Checked = False
+            DinámicoToolStripMenuItem.Checked = False
             NuloToolStripMenuItem.Checked = False
-        Else : mnuEsp.Checked = True
+        Else : BajoToolStripMenuItem.Checked = True
         End If
         Label2.Visible = True
         Label2.Text = "Energia baja.."
@@ -197,9 +197,9 @@ SalVacio:
     End Sub
     Private Sub NuloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuloToolStripMenuItem.Click
         If NuloToolStripMenuItem.Checked = True Then
-            ToolStripMenuItem2.Checked = False
-            ToolStripMenuItem1.Checked = False
-            mnuEsp.Checked = False
+            SociableToolStripMenuItem.Checked = False
+            DinámicoToolStripMenuItem.Checked = False
+            BajoToolStripMenuItem.Checked = False
         Else : NuloToolStripMenuItem.Checked = True
         End If
         Label2.Visible = True
@@ -321,7 +321,7 @@ SalVacio:
     Private Sub TiempoDeEmbarazoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TiempoDeEmbarazoToolStripMenuItem.Click
         If TiempoDeEmbarazoToolStripMenuItem.Checked = True Then
             mnuCirc.Checked = False
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
@@ -341,7 +341,7 @@ SalVacio:
     Private Sub SiYaNoMestruasMásToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiYaNoMestruasMásToolStripMenuItem.Click
         If SiYaNoMestruasMásToolStripMenuItem.Checked = True Then
             mnuCirc.Checked = False
-            mnuSalir2.Checked = False
+            DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False

@@ -471,9 +471,9 @@ errTrueFalse:
 	End Sub
 	
 	
-	Private Sub mnuSalir2_Click(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSalir2.Click
+	Private Sub DíasDeMenstruaciónToolStripMenuItem_Click(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles DíasDeMenstruaciónToolStripMenuItem.Click
 		'menstru, modifica estado del check
-		If mnuSalir2.Checked = True Then
+		If DíasDeMenstruaciónToolStripMenuItem.Checked = True Then
 			mnuCirc.Checked = False
 			DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
 			DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
@@ -481,7 +481,7 @@ errTrueFalse:
 			TiempoDeEmbarazoToolStripMenuItem.Checked = False
 			SiYaNoMestruasMásToolStripMenuItem.Checked = False
 		Else
-			mnuSalir2.Checked = True
+			DíasDeMenstruaciónToolStripMenuItem.Checked = True
 		End If
 		Label3.Visible = True
 		Label3.Text = "Menstruando"
@@ -492,7 +492,7 @@ errTrueFalse:
 	''' This returns to the moon view. It hides all six calendars, stops the hint timers, hides Form6,
 	''' Form3 and frmEdito1, and shows Form7.
 	''' </summary>
-	Private Sub mnuArchivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuArchivo.Click
+	Private Sub mnuCiclo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCiclo.Click
 		Label1.Visible = False
 		Label14.Visible = True
 		PictureBox1.Enabled = True
@@ -504,7 +504,7 @@ errTrueFalse:
 		MonthCalendar6.Visible = False
 		' These two calls hide the help and the cycle pictures, so nothing from the previous view
 		' stays on screen.
-		AyudaInvisivle()
+		AyudaInvisible()
 		InVisiblePic()
 		TextBox8.Visible = False
 		Timer1.Enabled = False
@@ -512,7 +512,7 @@ errTrueFalse:
 		Timer3.Enabled = False
 		PictureBox3.BorderStyle = BorderStyle.None
 		PictureBox3.BackColor = System.Drawing.Color.White
-		mnuArchivo.BackColor = System.Drawing.Color.White
+		mnuCiclo.BackColor = System.Drawing.Color.White
 		mnuOp.BackColor = System.Drawing.Color.White
 		Form6.Visible = False
 		Form3.Visible = False

@@ -46,8 +46,8 @@ Imports VB = Microsoft.VisualBasic
 	''' </summary>
 	Public WithEvents mnuCirc As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents sep As System.Windows.Forms.ToolStripSeparator
-	Public WithEvents mnuSalir2 As System.Windows.Forms.ToolStripMenuItem
-	Public WithEvents mnuArchivo As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents DíasDeMenstruaciónToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents mnuCiclo As System.Windows.Forms.ToolStripMenuItem
 	''' <summary>
 	''' These five dialogs are Public, so code holding a reference to this form can configure and
 	''' show them.

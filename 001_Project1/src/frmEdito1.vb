@@ -332,7 +332,7 @@ nun:
 	
 	Private Sub Label1_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label1.MouseLeave
 		With Label1
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -364,7 +364,7 @@ nun:
 	
 	Private Sub Label10_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label10.MouseLeave
 		With Label10
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -390,7 +390,7 @@ nun:
 	
 	Private Sub Label11_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label11.MouseLeave
 		With Label11
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -658,7 +658,7 @@ errl1:
 	
 	Private Sub Label9_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label9.MouseLeave
 		With Label9
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -692,24 +692,24 @@ errl1:
 			.ForeColor = clrLinkInactive
 		End With
 		With Label9
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 		With Label10
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 		
 		With Label11
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 		
 		With Label2
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 		With Label1
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 		With Label4
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -721,7 +721,7 @@ errl1:
 	
 	Private Sub Label4_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label4.MouseLeave
 		With Label4
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	
@@ -737,7 +737,7 @@ errl1:
 	
 	Private Sub Label5_MouseLeave(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label5.MouseLeave
 		With Label5
-			.ForeColor = lb26green
+			.ForeColor = clrLinkGreen
 		End With
 	End Sub
 	

@@ -14,7 +14,7 @@ Public Class MarksTests
     <Fact> Sub CycleStageIsCheckedAloneAndShown()
         LogIn()
         With Forms.form5
-            Mark(.mnuSalir2, .mnuCirc, .Label3, "Menstruasté Hoy...")
+            Mark(.DíasDeMenstruaciónToolStripMenuItem, .mnuCirc, .Label3, "Menstruasté Hoy...")
             Mark(.mnuCirc, .TiempoDeEmbarazoToolStripMenuItem, .Label3, "Tiempo de embarazo")
         End With
     End Sub
@@ -23,7 +23,7 @@ Public Class MarksTests
         LogIn()
         With Forms.form5
             Assert.Equal(ToolStripItemPlacement.Main, .mnuOp.Placement)
-            Mark(.ToolStripMenuItem1, .ToolStripMenuItem2, .Label2, "Estas sociable")
+            Mark(.DinámicoToolStripMenuItem, .SociableToolStripMenuItem, .Label2, "Estas sociable")
             Mark(.TranquilidadToolStripMenuItem, .IntuicionToolStripMenuItem, .Label8, "Estoy con intuición")
             Mark(.FatigaToolStripMenuItem, .CambiosFisicosToolStripMenuItem, .Label5, "Siento cambios físicos")
             Mark(.TranquiloToolStripMenuItem, .IntranquiloToolStripMenuItem, .Label10, "Sueño Intranquilo")
@@ -37,11 +37,11 @@ Public Class MarksTests
         LogIn()
         With Forms.form5
             Click(.mnuCirc)
-            Click(.ToolStripMenuItem1)
+            Click(.DinámicoToolStripMenuItem)
             Click(.FatigaToolStripMenuItem)
             Assert.True(.Label13.Visible)
             Click(.Label13)
-            Assert.False(.mnuCirc.Checked OrElse .ToolStripMenuItem1.Checked)
+            Assert.False(.mnuCirc.Checked OrElse .DinámicoToolStripMenuItem.Checked)
             Assert.False(.Label2.Visible OrElse .Label3.Visible OrElse .Label5.Visible OrElse .Label13.Visible)
         End With
     End Sub

@@ -12,7 +12,7 @@ Public Class PasswordTests
             Assert.Same(.TextBox6, .ActiveControl)
             Enter(.TextBox6, "Selene")
             Assert.Equal("Selene", File.ReadAllLines("olvido.Age")(0))
-            Assert.True(.mnuArchivo.Enabled AndAlso .mnuOp.Enabled AndAlso .PictureBox1.Enabled)
+            Assert.True(.mnuCiclo.Enabled AndAlso .mnuOp.Enabled AndAlso .PictureBox1.Enabled)
             Assert.True(.PictureBox1.Visible AndAlso .PictureBox10.Visible AndAlso .PictureBox11.Visible)
             Assert.False(.TextBox4.Visible OrElse .TextBox5.Visible OrElse .TextBox6.Visible)
         End With
@@ -24,10 +24,10 @@ Public Class PasswordTests
         With Forms.form5
             Enter(.TextBox5, "sol")
             Assert.Equal("Contraseña equivocada...", .Label1.Text)
-            Assert.False(.mnuArchivo.Enabled OrElse .PictureBox1.Enabled)
+            Assert.False(.mnuCiclo.Enabled OrElse .PictureBox1.Enabled)
             .TextBox5.Focus()
             Enter(.TextBox5, "luna1")
-            Assert.True(.mnuArchivo.Enabled AndAlso .PictureBox1.Visible AndAlso Forms.Form3.Enabled)
+            Assert.True(.mnuCiclo.Enabled AndAlso .PictureBox1.Visible AndAlso Forms.Form3.Enabled)
         End With
     End Sub
 
@@ -62,12 +62,12 @@ Public Class PasswordTests
         With Forms.form5
             Click(.Label15)
             Assert.Equal("Anotá una contraseña, y ENTER", .Label1.Text)
-            Assert.False(.mnuArchivo.Enabled OrElse .PictureBox1.Visible)
+            Assert.False(.mnuCiclo.Enabled OrElse .PictureBox1.Visible)
             Enter(.TextBox4, "sol22")
             Assert.Equal("sol22", File.ReadAllLines("senha.Age")(0))
             Enter(.TextBox5, "sol22")
             Enter(.TextBox6, "Selene")
-            Assert.True(.mnuArchivo.Enabled AndAlso .PictureBox1.Visible)
+            Assert.True(.mnuCiclo.Enabled AndAlso .PictureBox1.Visible)
         End With
     End Sub
 End Class

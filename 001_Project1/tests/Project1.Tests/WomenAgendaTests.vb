@@ -9,7 +9,7 @@ Public Class WomenAgendaTests
     ' After "Hoy menstrué" and a mood, a new entry with a note is saved.
     Private Sub SaveEntry()
         Click(Forms.form5.mnuCirc)
-        Click(Forms.form5.ToolStripMenuItem2)
+        Click(Forms.form5.SociableToolStripMenuItem)
         Click(Forms.Form6.PictureBox3)
         Forms.Form6.TextBox5.Text = "Hoy me siento bien"
         Click(Forms.Form6.Label15)
