@@ -18,121 +18,121 @@ Partial Public Class form5
         estemonth = Label1.Text
         esteYear = TextBox3.Text
         esteYear = TextBox3.Text
-        Dim x, m, dias, fase, m1 As Integer
+        Dim DiaLunar, DesfaseAño, Calcula, fase, DesfaseMes As Integer
 
         ' Months 1 to 3 share offset 0. From April on, the offset rises by one each month,
         ' reaching 9 for December.
         If estemonth = 1 Then
-            m1 = 0
+            DesfaseMes = 0
         ElseIf estemonth = 2 Then
-            m1 = 0
+            DesfaseMes = 0
         ElseIf estemonth = 3 Then
-            m1 = 0
+            DesfaseMes = 0
         ElseIf estemonth = 4 Then
-            m1 = 1
+            DesfaseMes = 1
         ElseIf estemonth = 5 Then
-            m1 = 2
+            DesfaseMes = 2
         ElseIf estemonth = 6 Then
-            m1 = 3
+            DesfaseMes = 3
         ElseIf estemonth = 7 Then
-            m1 = 4
+            DesfaseMes = 4
         ElseIf estemonth = 8 Then
-            m1 = 5
+            DesfaseMes = 5
         ElseIf estemonth = 9 Then
-            m1 = 6
+            DesfaseMes = 6
         ElseIf estemonth = 10 Then
-            m1 = 7
+            DesfaseMes = 7
         ElseIf estemonth = 11 Then
-            m1 = 8
+            DesfaseMes = 8
         ElseIf estemonth = 12 Then
-            m1 = 9
+            DesfaseMes = 9
         End If
 
         '1 =Luna Nueva; 2= Luna camino a Creciente; 3= LunaCreciente; 4= Creciente camino Llena; 5=luna Llena; 6= llena camino menguante; 7= Luna Menguante; 8= Menguante camino a Nueva
 
         If esteYear = 2015 Then
-            m = 11
+            DesfaseAño = 11
         ElseIf esteYear = 2016 Then
-            m = 21
+            DesfaseAño = 21
         ElseIf esteYear = 2017 Then
-            m = 3
+            DesfaseAño = 3
         ElseIf esteYear = 2018 Then
-            m = 14
+            DesfaseAño = 14
         ElseIf esteYear = 2019 Then
-            m = 25
+            DesfaseAño = 25
         ElseIf esteYear = 2020 Then
-            m = 6
+            DesfaseAño = 6
         ElseIf esteYear = 2021 Then
-            m = 20
+            DesfaseAño = 20
         ElseIf esteYear = 2022 Then
-            m = 28
+            DesfaseAño = 28
         ElseIf esteYear = 2023 Then
-            m = 9
+            DesfaseAño = 9
         ElseIf esteYear = 2024 Then
-            m = 19
+            DesfaseAño = 19
         ElseIf esteYear = 2025 Then
-            m = 2
+            DesfaseAño = 2
         End If
 
         ' Example: 10 May 2017 gives 3 + 2 + 10 = 15. A year outside 2015 to 2025 matches no
-        ' branch above, so m stays 0 and only the month and day count.
-        dias = m + m1 + esteDay
-        Label4.Text = dias
+        ' branch above, so DesfaseAño stays 0 and only the month and day count.
+        Calcula = DesfaseAño + DesfaseMes + esteDay
+        Label4.Text = Calcula
 
         ' Sums from 17 to 29 are used as they are. Any other sum is taken modulo 30, so 15 stays
         ' 15, 31 becomes 1 and 68 becomes 8.
-        If dias = 17 Or dias = 18 Or dias = 19 Or dias = 20 Or dias = 21 Or dias = 22 Or dias = 23 Or dias = 24 Or dias = 25 Or dias = 26 Or dias = 27 Or dias = 28 Or dias = 29 Then
-            x = dias
+        If Calcula = 17 Or Calcula = 18 Or Calcula = 19 Or Calcula = 20 Or Calcula = 21 Or Calcula = 22 Or Calcula = 23 Or Calcula = 24 Or Calcula = 25 Or Calcula = 26 Or Calcula = 27 Or Calcula = 28 Or Calcula = 29 Then
+            DiaLunar = Calcula
 
         Else
-            x = dias Mod 30
+            DiaLunar = Calcula Mod 30
         End If
 
         ' Blue marks the phase result. MonthCalendar4_MouseLeave sets the colour back to black and
         ' clears the text.
         Label6.ForeColor = Color.Blue
-        ' x runs from 0 to 29, so the example above ends here as "Luna llena".
-        If x = 0 Then
+        ' DiaLunar runs from 0 to 29, so the example above ends here as "Luna llena".
+        If DiaLunar = 0 Then
             fase = 0
             ' Only the two new-moon branches also update Form3.Label19.
             Form3.Label19.Text = "Luna nueva"
             Label6.Text = "Luna Nueva"
             Label1.Text = "Luna Nueva"
-        ElseIf x = 1 Or dias = -1 Then
+        ElseIf DiaLunar = 1 Or Calcula = -1 Then
             fase = 1
             Form3.Label19.Text = "Luna nueva"
             Label6.Text = "Luna Nueva"
             Label1.Text = "Luna Nueva"
-        ElseIf x = 2 Or x = 3 Or x = 4 Or x = 5 Or x = 6 Or x = -2 Or x = -3 Or x = -4 Or x = -5 Or x = -6 Then
+        ElseIf DiaLunar = 2 Or DiaLunar = 3 Or DiaLunar = 4 Or DiaLunar = 5 Or DiaLunar = 6 Or DiaLunar = -2 Or DiaLunar = -3 Or DiaLunar = -4 Or DiaLunar = -5 Or DiaLunar = -6 Then
             fase = 2
             Label6.Text = "Luna camino a Creciente"
             Label1.Text = "Luna camino a Creciente"
 
-        ElseIf x = 7 Or x = 8 Or x = -7 Or x = -8 Then
+        ElseIf DiaLunar = 7 Or DiaLunar = 8 Or DiaLunar = -7 Or DiaLunar = -8 Then
             fase = 3
             Label6.Text = "Luna Cresciente"
             Label1.Text = "Luna Cresciente"
-        ElseIf x = 9 Or x = 10 Or x = 11 Or x = 12 Or x = 13 Or x = 14 Or x = -14 Or x = -9 Or x = -10 Or x = -11 Or x = -12 Or x = -13 Then
+        ElseIf DiaLunar = 9 Or DiaLunar = 10 Or DiaLunar = 11 Or DiaLunar = 12 Or DiaLunar = 13 Or DiaLunar = 14 Or DiaLunar = -14 Or DiaLunar = -9 Or DiaLunar = -10 Or DiaLunar = -11 Or DiaLunar = -12 Or DiaLunar = -13 Then
             fase = 4
             Label6.Text = "Creciente camino a llena"
             Label1.Text = "Creciente camino a llena"
 
-        ElseIf x = 15 Or x = 16 Or x = -15 Or x = -16 Then
+        ElseIf DiaLunar = 15 Or DiaLunar = 16 Or DiaLunar = -15 Or DiaLunar = -16 Then
             fase = 5
             Label6.Text = "Luna llena"
             Label1.Text = "Luna llena"
 
-        ElseIf x = 17 Or x = 18 Or x = 19 Or x = 20 Or x = 21 Or x = -17 Or x = -18 Or x = -19 Or x = -20 Or x = -21 Then
+        ElseIf DiaLunar = 17 Or DiaLunar = 18 Or DiaLunar = 19 Or DiaLunar = 20 Or DiaLunar = 21 Or DiaLunar = -17 Or DiaLunar = -18 Or DiaLunar = -19 Or DiaLunar = -20 Or DiaLunar = -21 Then
             fase = 6
             Label6.Text = "Llena camino a Menguante"
             Label1.Text = "Llena camino a Menguante"
 
-        ElseIf x = 22 Or x = 23 Or x = -22 Or x = -23 Then
+        ElseIf DiaLunar = 22 Or DiaLunar = 23 Or DiaLunar = -22 Or DiaLunar = -23 Then
             fase = 7
             Label6.Text = "Luna Menguante"
             Label1.Text = "Luna Menguante"
 
-        ElseIf x = 24 Or x = 25 Or x = 26 Or x = 27 Or x = 28 Or x = 29 Or x = -24 Or x = -25 Or x = -26 Or x = -27 Or x = -28 Or x = -29 Then
+        ElseIf DiaLunar = 24 Or DiaLunar = 25 Or DiaLunar = 26 Or DiaLunar = 27 Or DiaLunar = 28 Or DiaLunar = 29 Or DiaLunar = -24 Or DiaLunar = -25 Or DiaLunar = -26 Or DiaLunar = -27 Or DiaLunar = -28 Or DiaLunar = -29 Then
             fase = 8
             Label6.Text = "Menguante camino a Nueva"
             Label1.Text = "Menguante camino a Nueva"

@@ -337,8 +337,8 @@ Partial Public Class form5
     ''' PictureBox5. It reads the esteDay and estemonth values stored by the day and month boxes.
     ''' </summary>
     Private Sub TextBox3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.Leave
-        Dim bbb As Integer
-        Dim sum, aaa, Esteimn, Fase As Integer
+        Dim DiaLunar As Integer
+        Dim DesfaseAño, Calcula, DesfaseMes, Fase As Integer
         ' With no year typed yet there is nothing to work out.
         If TextBox3.Text = "" Then Exit Sub
         esteYear = TextBox3.Text
@@ -346,100 +346,100 @@ Partial Public Class form5
         ' Month offset: January to March share 0, then April is 1, rising by one each month to 9
         ' for December.
         If estemonth = 1 Then
-            Esteimn = 0
+            DesfaseMes = 0
         ElseIf estemonth = 2 Then
-            Esteimn = 0
+            DesfaseMes = 0
         ElseIf estemonth = 3 Then
-            Esteimn = 0
+            DesfaseMes = 0
         ElseIf estemonth = 4 Then
-            Esteimn = 1
+            DesfaseMes = 1
         ElseIf estemonth = 5 Then
-            Esteimn = 2
+            DesfaseMes = 2
         ElseIf estemonth = 6 Then
-            Esteimn = 3
+            DesfaseMes = 3
         ElseIf estemonth = 7 Then
-            Esteimn = 4
+            DesfaseMes = 4
         ElseIf estemonth = 8 Then
-            Esteimn = 5
+            DesfaseMes = 5
         ElseIf estemonth = 9 Then
-            Esteimn = 6
+            DesfaseMes = 6
         ElseIf estemonth = 10 Then
-            Esteimn = 7
+            DesfaseMes = 7
         ElseIf estemonth = 11 Then
-            Esteimn = 8
+            DesfaseMes = 8
         ElseIf estemonth = 12 Then
-            Esteimn = 9
+            DesfaseMes = 9
         End If
 
         ' Year offsets exist only for 2015 to 2025, the same range the year box accepts on Enter.
-        ' Any other year leaves sum at 0.
+        ' Any other year leaves DesfaseAño at 0.
         If esteYear = 2015 Then
-            sum = 11
+            DesfaseAño = 11
         ElseIf esteYear = 2016 Then
-            sum = 21
+            DesfaseAño = 21
         ElseIf esteYear = 2017 Then
-            sum = 3
+            DesfaseAño = 3
         ElseIf esteYear = 2018 Then
-            sum = 14
+            DesfaseAño = 14
         ElseIf esteYear = 2019 Then
-            sum = 25
+            DesfaseAño = 25
         ElseIf esteYear = 2020 Then
-            sum = 6
+            DesfaseAño = 6
         ElseIf esteYear = 2021 Then
-            sum = 20
+            DesfaseAño = 20
         ElseIf esteYear = 2022 Then
-            sum = 28
+            DesfaseAño = 28
         ElseIf esteYear = 2023 Then
-            sum = 9
+            DesfaseAño = 9
         ElseIf esteYear = 2024 Then
-            sum = 19
+            DesfaseAño = 19
         ElseIf esteYear = 2025 Then
-            sum = 2
+            DesfaseAño = 2
         End If
 
         ' The phase index is the year offset plus the month offset plus the day. For 6 August 2015
         ' that is 11 + 5 + 6 = 22, and for 10 December 2024 it is 19 + 9 + 10 = 38.
-        aaa = sum + Esteimn + esteDay
-        Label4.Text = aaa
+        Calcula = DesfaseAño + DesfaseMes + esteDay
+        Label4.Text = Calcula
 
         ' Sums from 17 to 29 are kept as they are. Any other sum is taken modulo 30, so 22 stays 22,
         ' 38 becomes 8, 68 becomes 8 and 3 stays 3.
-        If aaa = 17 Or aaa = 18 Or aaa = 19 Or aaa = 20 Or aaa = 21 Or aaa = 22 Or aaa = 23 Or aaa = 24 Or aaa = 25 Or aaa = 26 Or aaa = 27 Or aaa = 28 Or aaa = 29 Then
-            bbb = aaa
+        If Calcula = 17 Or Calcula = 18 Or Calcula = 19 Or Calcula = 20 Or Calcula = 21 Or Calcula = 22 Or Calcula = 23 Or Calcula = 24 Or Calcula = 25 Or Calcula = 26 Or Calcula = 27 Or Calcula = 28 Or Calcula = 29 Then
+            DiaLunar = Calcula
         Else
-            bbb = aaa Mod 30
+            DiaLunar = Calcula Mod 30
         End If
 
         ' Only the two new moon branches also write Form3.Label19 and call invisible().
-        If bbb = 0 Then
+        If DiaLunar = 0 Then
             Fase = 0
             Form3.Label19.Text = "Luna nueva" 'lo llevo a la etiqueta de la cuarta forma
             Label6.Text = "Luna Nueva"
             invisible()
-        ElseIf bbb = 1 Or aaa = -1 Then
+        ElseIf DiaLunar = 1 Or Calcula = -1 Then
             Fase = 1
             Form3.Label19.Text = "Luna nueva" 'lo llevo a la etiqueta de la cuarta forma
             Label6.Text = "Luna Nueva"
             invisible()
-        ElseIf bbb = 2 Or bbb = 3 Or bbb = 4 Or bbb = 5 Or bbb = 6 Or bbb = -2 Or bbb = -3 Or bbb = -4 Or bbb = -5 Or bbb = -6 Then
+        ElseIf DiaLunar = 2 Or DiaLunar = 3 Or DiaLunar = 4 Or DiaLunar = 5 Or DiaLunar = 6 Or DiaLunar = -2 Or DiaLunar = -3 Or DiaLunar = -4 Or DiaLunar = -5 Or DiaLunar = -6 Then
             Fase = 2
             Label6.Text = "Luna camino a Creciente"
-        ElseIf bbb = 7 Or bbb = 8 Or bbb = -7 Or bbb = -8 Then
+        ElseIf DiaLunar = 7 Or DiaLunar = 8 Or DiaLunar = -7 Or DiaLunar = -8 Then
             Fase = 3
             Label6.Text = "Luna Crescient"
-        ElseIf bbb = 9 Or bbb = 10 Or bbb = 11 Or bbb = 12 Or bbb = 13 Or bbb = 14 Or bbb = -14 Or bbb = -9 Or bbb = -10 Or bbb = -11 Or bbb = -12 Or bbb = -13 Then
+        ElseIf DiaLunar = 9 Or DiaLunar = 10 Or DiaLunar = 11 Or DiaLunar = 12 Or DiaLunar = 13 Or DiaLunar = 14 Or DiaLunar = -14 Or DiaLunar = -9 Or DiaLunar = -10 Or DiaLunar = -11 Or DiaLunar = -12 Or DiaLunar = -13 Then
             Fase = 4
             Label6.Text = " Creciente camino a llena"
-        ElseIf bbb = 15 Or bbb = 16 Or bbb = -15 Or bbb = -16 Then
+        ElseIf DiaLunar = 15 Or DiaLunar = 16 Or DiaLunar = -15 Or DiaLunar = -16 Then
             Fase = 5
             Label6.Text = "Luna llena"
-        ElseIf bbb = 17 Or bbb = 18 Or bbb = 19 Or bbb = 20 Or bbb = 21 Or bbb = -17 Or bbb = -18 Or bbb = -19 Or bbb = -20 Or bbb = -21 Then
+        ElseIf DiaLunar = 17 Or DiaLunar = 18 Or DiaLunar = 19 Or DiaLunar = 20 Or DiaLunar = 21 Or DiaLunar = -17 Or DiaLunar = -18 Or DiaLunar = -19 Or DiaLunar = -20 Or DiaLunar = -21 Then
             Fase = 6
             Label6.Text = "Llena camino a Menguante"
-        ElseIf bbb = 22 Or bbb = 23 Or bbb = -22 Or bbb = -23 Then
+        ElseIf DiaLunar = 22 Or DiaLunar = 23 Or DiaLunar = -22 Or DiaLunar = -23 Then
             Fase = 7
             Label6.Text = "Luna Menguante"
-        ElseIf bbb = 24 Or bbb = 25 Or bbb = 26 Or bbb = 27 Or bbb = 28 Or bbb = 29 Or bbb = -24 Or bbb = -25 Or bbb = -26 Or bbb = -27 Or bbb = -28 Or bbb = -29 Then
+        ElseIf DiaLunar = 24 Or DiaLunar = 25 Or DiaLunar = 26 Or DiaLunar = 27 Or DiaLunar = 28 Or DiaLunar = 29 Or DiaLunar = -24 Or DiaLunar = -25 Or DiaLunar = -26 Or DiaLunar = -27 Or DiaLunar = -28 Or DiaLunar = -29 Then
             Fase = 8
             Label6.Text = "Menguante camino a Nueva"
         End If

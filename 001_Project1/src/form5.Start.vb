@@ -172,10 +172,10 @@ errTrueFalse:
 		Dim resultado As Integer
 		Dim Year1 As Integer
 		Dim Dias As Integer
-		Dim Días As Integer
+		Dim DesfaseMes As Integer
 		Dim Calcula As Integer
-		Dim Calcula2 As Integer
-		Dim Calcula3 As Integer
+		Dim DesfaseAño As Integer
+		Dim DiaLunar As Integer
 		
 		' Focus goes to TextBox4 when it is shown, and to TextBox5 otherwise.
 		If TextBox4.Visible = True Then
@@ -194,235 +194,235 @@ errTrueFalse:
 		Dias = DateAndTime.Day(dia1)
 		'CALCULO LOS DIAS (LOS SUMO)
 		If Mes = 1 Then
-			Días = 0
+			DesfaseMes = 0
 		ElseIf Mes = 2 Then 
-			Días = 0
+			DesfaseMes = 0
 		ElseIf Mes = 3 Then 
-			Días = 0
+			DesfaseMes = 0
 		ElseIf Mes = 4 Then 
-			Días = 1
+			DesfaseMes = 1
 		ElseIf Mes = 5 Then 
-			Días = 2
+			DesfaseMes = 2
 		ElseIf Mes = 6 Then 
-			Días = 3
+			DesfaseMes = 3
 		ElseIf Mes = 7 Then 
-			Días = 4
+			DesfaseMes = 4
 		ElseIf Mes = 8 Then 
-			Días = 5
+			DesfaseMes = 5
 		ElseIf Mes = 9 Then 
-			Días = 6
+			DesfaseMes = 6
 		ElseIf Mes = 10 Then 
-			Días = 7
+			DesfaseMes = 7
 		ElseIf Mes = 11 Then 
-			Días = 8
+			DesfaseMes = 8
 		ElseIf Mes = 12 Then 
-			Días = 9
+			DesfaseMes = 9
 		End If
 		'FIN DE LA SUMA
 		' aca calcula luna nueva por año
 		If Year1 = 2015 Then
-			Calcula2 = 11
+			DesfaseAño = 11
 		ElseIf Year1 = 2016 Then 
-			Calcula2 = 21
+			DesfaseAño = 21
 		ElseIf Year1 = 2017 Then 
-			Calcula2 = 3
+			DesfaseAño = 3
 		ElseIf Year1 = 2018 Then 
-			Calcula2 = 14
+			DesfaseAño = 14
 		ElseIf Year1 = 2019 Then 
-			Calcula2 = 25
+			DesfaseAño = 25
 		ElseIf Year1 = 2020 Then 
-			Calcula2 = 6
+			DesfaseAño = 6
 		ElseIf Year1 = 2021 Then 
-			Calcula2 = 20
+			DesfaseAño = 20
 		ElseIf Year1 = 2022 Then 
-			Calcula2 = 28
+			DesfaseAño = 28
 		ElseIf Year1 = 2023 Then 
-			Calcula2 = 9
+			DesfaseAño = 9
 		ElseIf Year1 = 2024 Then 
-			Calcula2 = 19
+			DesfaseAño = 19
 		ElseIf Year1 = 2025 Then 
-			Calcula2 = 2
+			DesfaseAño = 2
 		End If
 		'Aca va sumando..
-		Calcula = Calcula2 + Días + Dias
+		Calcula = DesfaseAño + DesfaseMes + Dias
 		
 		'verifica el numero 29
 		If Calcula = 17 Or Calcula = 18 Or Calcula = 19 Or Calcula = 20 Or Calcula = 21 Or Calcula = 22 Or Calcula = 23 Or Calcula = 24 Or Calcula = 25 Or Calcula = 26 Or Calcula = 27 Or Calcula = 28 Or Calcula = 29 Then
-			Calcula3 = Calcula
+			DiaLunar = Calcula
 		Else
-			Calcula3 = Calcula Mod 30
+			DiaLunar = Calcula Mod 30
 			
 		End If
 		
 		' Each value shows its own picture and a phrase on Label14, and copies a shorter phase
 		' name to Form3.Label19 and Form1.Label1 so the other screens match.
-		If Calcula3 = 0 Then
+		If DiaLunar = 0 Then
 			resultado = 0
 			Label14.Text = "Luna nueva..." & ControlChars.Lf & " .... recreá tu interior"
 			PictureBox6.Visible = True
 			Form3.Label19.Text = "Luna nueva"
 			Form1.Label1.Text = "Luna nueva"
-		ElseIf Calcula3 = 1 Or Calcula = -1 Then 
+		ElseIf DiaLunar = 1 Or Calcula = -1 Then 
 			resultado = 1
 			Label14.Text = "Luna nueva..." & ControlChars.Lf & " ... recreá tu interior"
 			PictureBox7.Visible = True
 			Form3.Label19.Text = "Luna nueva"
 			Form1.Label1.Text = "Luna nueva"
-		ElseIf Calcula3 = 2 Or Calcula3 = -2 Then 
+		ElseIf DiaLunar = 2 Or DiaLunar = -2 Then 
 			resultado = 1
 			Label14.Text = "Luna nueva..." & ControlChars.Lf & " .. recreá tu interior"
 			PictureBox8.Visible = True
 			Form3.Label19.Text = "Luna nueva"
 			Form1.Label1.Text = "Luna nueva"
-		ElseIf Calcula3 = 3 Or Calcula3 = -3 Then 
+		ElseIf DiaLunar = 3 Or DiaLunar = -3 Then 
 			resultado = 1
 			Label14.Text = "Luna nueva..." & ControlChars.Lf & " . recreá tu interior"
 			PictureBox9.Visible = True
 			Form3.Label19.Text = "Luna nueva"
 			Form1.Label1.Text = "Luna nueva"
-		ElseIf Calcula3 = 4 Or Calcula3 = -4 Then 
+		ElseIf DiaLunar = 4 Or DiaLunar = -4 Then 
 			resultado = 2
 			Label14.Text = "Luna en camino a Creciente" & ControlChars.Lf & " ...ilumina tu espiritu"
 			PictureBox12.Visible = True
 			Form3.Label19.Text = "Luna en camino a Creciente"
 			Form1.Label1.Text = "Luna en camino a Creciente"
-		ElseIf Calcula3 = 5 Or Calcula3 = -5 Then 
+		ElseIf DiaLunar = 5 Or DiaLunar = -5 Then 
 			Label14.Text = "Luna en camino a Creciente" & ControlChars.Lf & " ...percibí la vida"
 			Form3.Label19.Text = "Luna en camino a Creciente"
 			Form1.Label1.Text = "Luna en camino a Creciente"
 			PictureBox13.Visible = True
-		ElseIf Calcula3 = 6 Or Calcula3 = -6 Then 
+		ElseIf DiaLunar = 6 Or DiaLunar = -6 Then 
 			Label14.Text = "Luna en camino a Creciente" & ControlChars.Lf & " ...dale luz a tu alma"
 			Form3.Label19.Text = "Luna en camino a Creciente"
 			PictureBox14.Visible = True
 			Form1.Label1.Text = "Luna en camino a Creciente"
-		ElseIf Calcula3 = 7 Or Calcula3 = -7 Then 
+		ElseIf DiaLunar = 7 Or DiaLunar = -7 Then 
 			resultado = 3
 			Form3.Label19.Text = "Luna Creciente"
 			PictureBox15.Visible = True
 			Form1.Label1.Text = "Luna Creciente"
 			Label14.Text = "Luna Creciente"
-		ElseIf Calcula3 = 8 Or Calcula = -8 Then 
+		ElseIf DiaLunar = 8 Or Calcula = -8 Then 
 			PictureBox16.Visible = True
 			Form3.Label19.Text = "Luna Creciente"
 			Form1.Label1.Text = "Luna Creciente"
 			Label14.Text = "Luna Creciente."
-		ElseIf Calcula3 = 9 Or Calcula = -9 Then 
+		ElseIf DiaLunar = 9 Or Calcula = -9 Then 
 			resultado = 4
 			PictureBox17.Visible = True
 			Label14.Text = "Luna Creciente camino a llena."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 10 Or Calcula = -10 Then 
+		ElseIf DiaLunar = 10 Or Calcula = -10 Then 
 			PictureBox18.Visible = True
 			Label14.Text = "Luna Creciente camino a llena.."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 11 Or Calcula = -11 Then 
+		ElseIf DiaLunar = 11 Or Calcula = -11 Then 
 			PictureBox19.Visible = True
 			Label14.Text = "Luna Creciente camino a llena..."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 12 Or Calcula = -12 Then 
+		ElseIf DiaLunar = 12 Or Calcula = -12 Then 
 			PictureBox20.Visible = True
 			Label14.Text = "Luna Creciente camino a llena...."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 13 Then 
+		ElseIf DiaLunar = 13 Then 
 			PictureBox21.Visible = True
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Label14.Text = "Luna Creciente camino a llena....."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 14 Or Calcula3 = -14 Then 
+		ElseIf DiaLunar = 14 Or DiaLunar = -14 Then 
 			PictureBox22.Visible = True
 			Label14.Text = "Luna Creciente camino a llena....."
 			Form3.Label19.Text = "Luna Creciente camino a llena."
 			Form1.Label1.Text = "Luna Creciente camino a llena."
-		ElseIf Calcula3 = 15 Or Calcula3 = -15 Then 
+		ElseIf DiaLunar = 15 Or DiaLunar = -15 Then 
 			resultado = 5
 			PictureBox23.Visible = True
 			Label14.Text = "Luna llena"
 			Form3.Label19.Text = "Luna llena"
 			Form1.Label1.Text = "Luna llena"
-		ElseIf Calcula3 = 16 Or Calcula3 = -16 Then 
+		ElseIf DiaLunar = 16 Or DiaLunar = -16 Then 
 			resultado = 5
 			Label14.Text = "Luna llena."
 			PictureBox24.Visible = True
 			Form3.Label19.Text = "Luna llena"
 			Form1.Label1.Text = "Luna llena"
-		ElseIf Calcula3 = 17 Or Calcula3 = -17 Then 
+		ElseIf DiaLunar = 17 Or DiaLunar = -17 Then 
 			resultado = 5
 			Label14.Text = "Luna llena camino a menguante"
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			Form1.Label1.Text = "Luna llena camino a menguante"
 			PictureBox25.Visible = True
-		ElseIf Calcula3 = 18 Or Calcula3 = -18 Then 
+		ElseIf DiaLunar = 18 Or DiaLunar = -18 Then 
 			resultado = 5
 			Label14.Text = "Luna llena camino a menguante."
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			PictureBox26.Visible = True
 			Form1.Label1.Text = "Luna llena camino a menguante"
-		ElseIf Calcula3 = 19 Or Calcula3 = -19 Then 
+		ElseIf DiaLunar = 19 Or DiaLunar = -19 Then 
 			resultado = 5
 			Label14.Text = "Luna llena camino a menguante.."
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			Form1.Label1.Text = "Luna llena camino a menguante"
 			PictureBox27.Visible = True
-		ElseIf Calcula3 = 20 Or Calcula3 = -20 Then 
+		ElseIf DiaLunar = 20 Or DiaLunar = -20 Then 
 			resultado = 5
 			Label14.Text = "Luna llena camino a menguante..."
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			Form1.Label1.Text = "Luna llena camino a menguante"
 			PictureBox28.Visible = True
-		ElseIf Calcula3 = 21 Or Calcula3 = -21 Then 
+		ElseIf DiaLunar = 21 Or DiaLunar = -21 Then 
 			resultado = 5
 			Label14.Text = "Luna llena camino a menguante...."
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			Form1.Label1.Text = "Luna llena camino a menguante"
 			PictureBox29.Visible = True
-		ElseIf Calcula3 = 22 Or Calcula3 = -22 Then 
+		ElseIf DiaLunar = 22 Or DiaLunar = -22 Then 
 			resultado = 7
 			Label14.Text = "Luna llena camino a menguante...."
 			Form3.Label19.Text = "Luna llena camino a menguante"
 			Form1.Label1.Text = "Luna llena camino a menguante"
 			PictureBox30.Visible = True
-		ElseIf Calcula3 = 23 Or Calcula3 = -23 Then 
+		ElseIf DiaLunar = 23 Or DiaLunar = -23 Then 
 			resultado = 7
 			Label14.Text = "Luna Menguante"
 			PictureBox31.Visible = True
 			Form3.Label19.Text = "Luna Menguante"
 			Form1.Label1.Text = "Luna Menguante"
-		ElseIf Calcula3 = 24 Or Calcula3 = -24 Then 
+		ElseIf DiaLunar = 24 Or DiaLunar = -24 Then 
 			resultado = 8
 			PictureBox32.Visible = True
 			Label14.Text = "Luna Menguante camino a Nueva"
 			Form3.Label19.Text = "Luna Menguante camino a Nueva"
 			Form1.Label1.Text = "Luna Menguante"
-		ElseIf Calcula3 = 25 Or Calcula3 = -25 Then 
+		ElseIf DiaLunar = 25 Or DiaLunar = -25 Then 
 			resultado = 8
 			Label14.Text = "Luna Menguante camino a Nueva."
 			Form3.Label19.Text = "Luna Menguante camino a Nueva"
 			PictureBox33.Visible = True
 			Form1.Label1.Text = "Luna Menguante camino a Nueva"
-		ElseIf Calcula3 = 26 Or Calcula3 = -26 Then 
+		ElseIf DiaLunar = 26 Or DiaLunar = -26 Then 
 			resultado = 8
 			Label14.Text = "Luna Menguante camino a Nueva.."
 			Form3.Label19.Text = "Luna Menguante camino a Nueva"
 			Form1.Label1.Text = "Luna Menguante camino a Nueva"
 			PictureBox34.Visible = True
-		ElseIf Calcula3 = 27 Or Calcula3 = -27 Then 
+		ElseIf DiaLunar = 27 Or DiaLunar = -27 Then 
 			resultado = 8
 			PictureBox35.Visible = True
 			Label14.Text = "Luna Menguante camino a Nueva..."
 			Form3.Label19.Text = "Luna Menguante camino a Nueva"
 			Form1.Label1.Text = "Luna Menguante camino a Nueva"
-		ElseIf Calcula3 = 28 Or Calcula3 = -28 Then 
+		ElseIf DiaLunar = 28 Or DiaLunar = -28 Then 
 			resultado = 8
 			PictureBox36.Visible = True
 			Label14.Text = "Luna Menguante camino a Nueva...."
 			Form3.Label19.Text = "Luna Menguante camino a Nueva"
 			Form1.Label1.Text = "Luna Menguante camino a Nueva"
-		ElseIf Calcula3 = 29 Or Calcula3 = -29 Then 
+		ElseIf DiaLunar = 29 Or DiaLunar = -29 Then 
 			resultado = 8
 			PictureBox36.Visible = True
 			Label14.Text = "Luna Menguante camino a Nueva....."
