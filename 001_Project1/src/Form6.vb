@@ -339,8 +339,6 @@ Partial Public Class Form6
     ''' 'O''Neil'.
     ''' </summary>
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-        Dim Psql As String
-        Dim PosicaoRegistro As String
         Dim c3 As String
         Dim c6 As String
 
@@ -416,7 +414,7 @@ Partial Public Class Form6
     Private Sub Letras_Nome_Btn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim psql As String
         Dim Total As Short
-        Dim pbusca_nome, resp, resp2, sPrompt As String
+        Dim pbusca_nome, resp, sPrompt As String
         Dim Contador As Short
 
 
@@ -462,7 +460,7 @@ Partial Public Class Form6
 
     Private Sub Nome_Completo_Btn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim psql As String
-        Dim resp, resp2, sPrompt, pbusca_nome As String
+        Dim resp, sPrompt, pbusca_nome As String
 
         pbusca_nome = InputBox("Informe o Nome Completo")
         'Define string com o comando SQL "SELECT".
@@ -749,7 +747,7 @@ Partial Public Class Form6
         Dim Psql As String
         Dim Total As Short
         Dim pbusca_Cidade As String
-        Dim resp, resp2, sPrompt As String
+        Dim resp, sPrompt As String
         Dim Contador As Short
         i = DateAndTime.Month(Today)
 

@@ -620,17 +620,15 @@ Partial Public Class form5
                     SaveFileDialog1.Filter = "Archivos de Agenda (olvido.Age)|olvido.Age"
                     Dim TmpString, ArchNum
                     TmpString = TextBox6.Text
-                    Dim mm(0) As Integer
-                    mm(0) = 1
                     ' This closes file number 1 in case an earlier write left it open.
-                    FileClose(mm)
+                    FileClose(1)
                     ArchNum = FreeFile()
                     NombreArchivo = SaveFileDialog1.FileName
                     ' Output mode replaces any existing file, so only the latest secret name is
                     ' kept.
                     FileOpen(ArchNum, NombreArchivo, OpenMode.Output)
                     PrintLine(1, TmpString)
-                    FileClose(mm)
+                    FileClose(1)
                     ' Exit Sub returns before the key handling at the end of the method.
                     Label1.Focus()
                     Exit Sub

@@ -714,9 +714,6 @@ Partial Public Class form5
         Form6.TextBox6.Visible = True
         Form6.TextBox6.Focus()
         Form6.TextBox6.ForeColor = Color.Gray
-
-        Dim NumeroMes As String = ""
-        NumeroMes = NumeroMes & MonthCalendar2.SelectionEnd
         ' The month number, as PictureBox3_Click stores it and PictureBox2_Click searches it:
         ' "15/08/2023" gives "8", "15/12/2026" gives "12".
         Form6.TextBox6.Text = Month(MonthCalendar2.SelectionEnd)

@@ -158,9 +158,6 @@ errTrueFalse:
 	End Function
 	
 	Private Sub form5_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		' Both values are only read into locals, so closing is never cancelled here.
-		Dim Cancel As Boolean = eventArgs.Cancel
-		Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 	End Sub
 	
 	Private Sub form5_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -269,11 +269,6 @@ err2:
 	Private Sub frmEdito1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim res As String
 		
-		Dim keyascii As Object
-		
-		keyascii = AcceptButton
-		keyascii = AcceptButton
-		
 		
 		
 		modificado = False
@@ -314,10 +309,6 @@ errl1:
 	End Sub
 	
 	Private Sub frmEdito1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		' Cancel is written back unchanged, so closing is never blocked here.
-		Dim Cancel As Boolean = eventArgs.Cancel
-		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		eventArgs.Cancel = Cancel
 	End Sub
 	
 	Private Sub Label1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label1.Click
@@ -337,20 +328,12 @@ nun:
 	End Sub
 	
 	Private Sub Label1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove
-		' Turns MouseButtons into VB6 values: Left &H100000 gives 1, Right &H200000 gives 2,
-		' Middle &H400000 gives 4.
-		Dim Button As Short = eventArgs.Button \ &H100000
-		' Turns ModifierKeys into VB6 shift flags: Shift &H10000 gives 1, Control &H20000 gives 2,
-		' Alt &H40000 gives 4.
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label1
 			.ForeColor = clrLinkHot
 		End With
 	End Sub
 	
 	Private Sub Label10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label10.Click
-		Dim keyascii As Object = AcceptButton
 		On Error GoTo nun
 		' OLE colours are laid out 0x00BBGGRR, so 255 preselects pure red.
 		CMDialog1Color.Color = ColorTranslator.FromOle(255)
@@ -369,16 +352,12 @@ nun:
 	End Sub
 	
 	Private Sub Label10_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label10.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label10
 			.ForeColor = clrLinkHot
 		End With
 	End Sub
 	
 	Private Sub Label11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label11.Click
-		Dim keyascii As Object = Me.AccessibleDescription
 		On Error GoTo nun
 		CMDialog1Color.Color = ColorTranslator.FromOle(255)
 		If CMDialog1Color.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
@@ -395,9 +374,6 @@ nun:
 	End Sub
 	
 	Private Sub Label11_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label11.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label11
 			.ForeColor = clrLinkHot
 		End With
@@ -424,9 +400,6 @@ nun:
 	End Sub
 	
 	Private Sub Label2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label2
 			.ForeColor = clrLinkHot
 		End With
@@ -475,24 +448,15 @@ nun:
 	End Sub
 	
 	Private Sub Label3_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label3
 			.ForeColor = clrLinkHot
 		End With
 	End Sub
 	
 	Private Sub Label7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 	End Sub
 	
 	Private Sub Label8_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 	End Sub
 	
 	Private Sub Label9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label9.Click
@@ -520,8 +484,6 @@ nun:
 	End Sub
 	
 	Private Sub mnuDarkBlueItem_Click(ByRef Index As Short)
-		Dim i As Short
-		
 		Select Case Index
 			Case 0
 				txtEdit.ForeColor = ColorTranslator.FromOle(RGB(0, 50, 175))
@@ -532,7 +494,7 @@ nun:
 	
 	Private Sub subAbrir()
 		Dim Datos As Object
-		Dim b4search As Object = AcceptButton
+		Dim Contenido As String = ""
 		On Error GoTo errl1
 		
 		
@@ -569,9 +531,9 @@ nun:
 		' therefore always ends with CrLf.
 		Do While Not EOF(1)
 			Datos = LineInput(1)
-			b4search = b4search + Datos + ControlChars.Cr + ControlChars.Lf
+			Contenido = Contenido + Datos + ControlChars.Cr + ControlChars.Lf
 		Loop 
-		txtEdit.Text = b4search
+		txtEdit.Text = Contenido
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		FileClose(1)
 		' Reset after filling txtEdit, because TextChanged has just set modificado.
@@ -663,9 +625,6 @@ errl1:
 	End Sub
 	
 	Private Sub Label9_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label9.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label9
 			.ForeColor = clrLinkHot
 		End With
@@ -679,9 +638,6 @@ errl1:
 	''' Restores every link label to its idle colour when the pointer comes back over the text.
 	''' </summary>
 	Private Sub txtEdit_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles txtEdit.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		
 		With Label5
 			.ForeColor = clrLinkInactive
 		End With
