@@ -249,8 +249,7 @@ Public Class Form1
         Dim excluir
         Dim VarNome = Text1.Text
         excluir = MsgBox(" Excluir el Nombre " & VarNome & " ? ", MsgBoxStyle.YesNo, "Excluir")
-        ' 6 is the Yes result of a YesNo MsgBox.
-        If excluir = 6 Then
+        If excluir = vbYes Then
             Tabela_Agenda.Delete()
         End If
 

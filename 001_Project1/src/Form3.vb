@@ -331,7 +331,7 @@ AQUI:
                 Pesquisa.MoveNext()
             Else
                 Limpa_Campos()
-                Resp = MsgBox("Nome não encontrado.", 64)
+                Resp = MsgBox("Nome não encontrado.", MsgBoxStyle.Information)
             End If
 
         Loop While Contador < TotalDeRegistros
@@ -356,7 +356,7 @@ AQUI:
             Resp = MsgBox(Msg, MsgBoxStyle.Information)
             Atualiza_Campos_Pesquisa_SQL()
         Else
-            Resp = MsgBox("Nome não encontrado.", 64)
+            Resp = MsgBox("Nome não encontrado.", MsgBoxStyle.Information)
         End If
     End Sub
 
@@ -512,7 +512,7 @@ AQUI:
                 Contador = Contador + 1
                 Pesquisa.MoveNext()
             Else
-                Resp = MsgBox("Nome ou Dia não encontrado.", 64)
+                Resp = MsgBox("Nome ou Dia não encontrado.", MsgBoxStyle.Information)
             End If
 
         Loop While Contador < TotalDeRegistros
@@ -571,7 +571,7 @@ AQUI:
         Tabela_Agenda.Fields("Pirulon").Value = Mid(TextBox2.Text, 1, 255)
         ' If Update raises an error, execution jumps to the end label, which tells the user.
         On Error GoTo AQUI
-        Tabela_Agenda.Update(1, False)
+        Tabela_Agenda.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Exit Sub
 AQUI:
         MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
@@ -582,8 +582,8 @@ AQUI:
         Dim Res As Object
         VarNome = Text1.Text
         Res = MsgBox(" Excluir o Nome " & VarNome & " ? ", MsgBoxStyle.YesNo, "Excluir")
-        ' 6 is the Yes button of a Yes/No box. Any other answer keeps the record.
-        If Res = 6 Then 'Botão SIM - Apaga registro
+        ' Any answer but Yes keeps the record.
+        If Res = vbYes Then 'Botão SIM - Apaga registro
             Tabela_Agenda.Delete()
         End If
         ' The recordset advances whether or not the user deleted. Past the last row it steps back

@@ -184,7 +184,7 @@ Partial Public Class form5
             cmd = "Play " + Cancion
             retorno = mciExecute(cmd)
         Catch err
-            MsgBox("Ha ocurrido un error!", 16, "Agenda Mujer")
+            MsgBox("Ha ocurrido un error!", MsgBoxStyle.Critical, "Agenda Mujer")
         End Try
         Label15.Visible = True
     End Sub

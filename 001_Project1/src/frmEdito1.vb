@@ -202,7 +202,7 @@ nun:
 		Exit Sub
 		
 err2: 
-		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", 0 & 64, "Problemas de funcionamiento")
+		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Problemas de funcionamiento")
 	End Sub
 	
 	
@@ -262,7 +262,7 @@ err2:
 		
 		
 err2: 
-		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", 0 & 64, "Problemas de funcionamiento")
+		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Problemas de funcionamiento")
 	End Sub
 	
 	
@@ -565,7 +565,7 @@ errl1:
 		Exit Sub
 		
 err0: 
-		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", 0 & 64, "Problemas de funcionamiento")
+		MsgBox("Experimento problemas. Guarde la información y reinicie el editor", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Problemas de funcionamiento")
 	End Sub
 	
 	Private Sub subGuardar()

@@ -9,7 +9,7 @@ namespace AUDIOCAPTURELib {
   [ComImportAttribute()]
   [GuidAttribute("A311D14D-9EE5-4132-885B-BA6BAD10C476")]
   [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
-  [TypeLibTypeAttribute(((short)(4112)))]
+  [TypeLibTypeAttribute(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FHidden)]
   public interface _DAudioCapture {
     
     [DispIdAttribute(22)]
@@ -113,7 +113,7 @@ namespace AUDIOCAPTURELib {
   [ComImportAttribute()]
   [GuidAttribute("833256F1-7EB6-4FF2-A3F2-4A7313F622AA")]
   [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
-  [TypeLibTypeAttribute(((short)(4096)))]
+  [TypeLibTypeAttribute(TypeLibTypeFlags.FDispatchable)]
   public interface _DAudioCaptureEvents {
     
     /// <summary>
