@@ -458,7 +458,7 @@ errTrueFalse:
 		ComLinea = LineInput(NroArchivo)
 		
 		' The saved password ends up in TextBox4 as plain text.
-		TextBox4.Text = CStr(ComLinea)
+		TextBox4.Text = ComLinea
 		FileClose(NroArchivo)
 		' Reset runs only when the dialog's FileName names an existing file.
 		If Dir(CMDialog1Open.FileName) = "" Then

@@ -169,7 +169,7 @@ namespace AUDIOCAPTURELib {
     /// </summary>
     public delegate void _DAudioCaptureEvents_SampleBufferEventHandler(ref object buffer);
     
-    [TypeLibType(((short)(TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))), Guid("18A3BF96-D448-49DD-BD9A-71C5ADA0FAE0")]
+    [TypeLibType(TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("18A3BF96-D448-49DD-BD9A-71C5ADA0FAE0")]
     [InterfaceType(ComInterfaceType.InterfaceIsDual)]
     public interface _DAudioCapture {
         
@@ -291,7 +291,7 @@ namespace AUDIOCAPTURELib {
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("AUDIOCAPTURELib._DAudioCaptureEvents\0\0")]
     [Guid("25B6AD70-DD2A-4DCE-ACF4-8D837AB2A939")]
-    [TypeLibType(((short)(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)))]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
     [ComImport()]
     public class AudioCaptureClass : _DAudioCapture, AudioCapture, _DAudioCaptureEvents_Event
     {
