@@ -682,7 +682,8 @@ Partial Public Class Form6
         'AE: Acentos y eñes.
         eventArgs.KeyChar = Chr(Key)
         Dim AE As Short
-        ' LePuCo's result replaces the typed key. When it returns 0, the key is swallowed at 1202.
+        ' LePuCo's result replaces the typed key. When it returns 0, the key is swallowed at the
+        ' end of this handler.
         AE = LePuCo(Key)
         modificado = True
         Key = AE
@@ -802,7 +803,7 @@ Partial Public Class Form6
         Form5.PictureBox10.Enabled = True
 
         ' This matches only the exact text with three dots, which is how Form5.Label3 supplies it
-        ' at 1630.
+        ' from mnuCirc_Click.
         If TextBox7.Text = "Menstruasté Hoy..." Then
             Form5.MonthCalendar1.Visible = False
             Form5.MonthCalendar2.Visible = True
@@ -1141,18 +1142,17 @@ Partial Public Class Form6
         TextBox5.Visible = True
         TextBox7.Visible = True
         ' TextBox7 is written three times in this handler. The value that stays is
-        ' Form5.Label3.Text, set at 1630.
+        ' Form5.Label3.Text, set by the cycle menu's handlers.
         TextBox7.Text = Form5.Label3.Text
         ' AddNew puts Tabela_Agenda into add mode with a blank row. Nothing reaches the database
-        ' until Label15_Click calls Update. That is why Label15 is enabled only in this handler
-        ' (1611).
+        ' until Label15_Click calls Update. That is why Label15 is enabled only in this handler.
         Tabela_Agenda.AddNew()
 
         Dim Hoje As String
         Hoje = ""
 
         ' Nome becomes the date, then five spaces, then the time, both in the current culture's
-        ' format. Text1 must keep this shape for the date conversion at 1271.
+        ' format. Text1 must keep this shape for the date conversion in PictureBox2_Click.
         Hoje = Hoje & VB.Today & "     " & TimeOfDay
 
         Me.Text1.Text = Hoje
