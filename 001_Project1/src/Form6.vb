@@ -803,7 +803,7 @@ Partial Public Class Form6
         Form5.PictureBox10.Enabled = True
 
         ' This matches only the exact text with three dots, which is how Form5.Label3 supplies it
-        ' from mnuCirc_Click.
+        ' from HoyMenstruéToolStripMenuItem_Click.
         If TextBox7.Text = "Menstruasté Hoy..." Then
             Form5.MonthCalendar1.Visible = False
             Form5.MonthCalendar2.Visible = True
@@ -1063,7 +1063,7 @@ Partial Public Class Form6
         Form5.MonthCalendar4.Visible = False
         Form5.MonthCalendar5.Visible = False
         Form5.MonthCalendar6.Visible = False
-        Form5.mnuCirc.Checked = False
+        Form5.HoyMenstruéToolStripMenuItem.Checked = False
         Form5.DíasDeMenstruaciónToolStripMenuItem.Checked = False
         Form5.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
         Form5.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False

@@ -21,10 +21,10 @@ Partial Public Class form5
         Form6.PictureBox1.Visible = False
         AyudaInvisible()
     End Sub
-    Private Sub mnuCirc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuCirc.Click
-        ' If the click left mnuCirc checked, the other cycle stages are cleared. If it left it
-        ' unchecked, it is checked again, so a clicked stage always stays marked.
-        If mnuCirc.Checked = True Then
+    Private Sub HoyMenstruéToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoyMenstruéToolStripMenuItem.Click
+        ' If the click left HoyMenstruéToolStripMenuItem checked, the other cycle stages are cleared.
+        ' If it left it unchecked, it is checked again, so a clicked stage always stays marked.
+        If HoyMenstruéToolStripMenuItem.Checked = True Then
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
@@ -32,7 +32,7 @@ Partial Public Class form5
             TiempoDeEmbarazoToolStripMenuItem.Checked = False
             SiYaNoMestruasMásToolStripMenuItem.Checked = False
         Else
-            mnuCirc.Checked = True
+            HoyMenstruéToolStripMenuItem.Checked = True
         End If
         mnuCiclo.Visible = True
         Label3.Visible = True
@@ -44,12 +44,12 @@ Partial Public Class form5
     ''' <summary>
     ''' This puts back the caption that MouseMove replaced with a hint.
     ''' </summary>
-    Private Sub mnuCirc_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuCirc.MouseLeave
-        mnuCirc.Text = "Hoy Menstrué..."
+    Private Sub HoyMenstruéToolStripMenuItem_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoyMenstruéToolStripMenuItem.MouseLeave
+        HoyMenstruéToolStripMenuItem.Text = "Hoy Menstrué..."
     End Sub
-    Private Sub mnuCirc_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles mnuCirc.MouseMove
+    Private Sub HoyMenstruéToolStripMenuItem_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HoyMenstruéToolStripMenuItem.MouseMove
         Label3.Visible = False
-        mnuCirc.Text = "Hoy menstrué... Click si fué hoy"
+        HoyMenstruéToolStripMenuItem.Text = "Hoy menstrué... Click si fué hoy"
     End Sub
     Private Sub DíasDeMenstruaciónToolStripMenuItem_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DíasDeMenstruaciónToolStripMenuItem.MouseLeave
         DíasDeMenstruaciónToolStripMenuItem.Text = "Días de Menstruación "
@@ -62,7 +62,7 @@ Partial Public Class form5
     Private Sub DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Click
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked) Then
-            mnuCirc.Checked = False
+            HoyMenstruéToolStripMenuItem.Checked = False
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
@@ -86,7 +86,7 @@ Partial Public Class form5
     Private Sub DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Click
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked) Then
-            mnuCirc.Checked = False
+            HoyMenstruéToolStripMenuItem.Checked = False
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
@@ -110,7 +110,7 @@ Partial Public Class form5
     Private Sub Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Click
         ' Clicking always leaves this stage checked and clears the other stages listed.
         If (Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked) Then
-            mnuCirc.Checked = False
+            HoyMenstruéToolStripMenuItem.Checked = False
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False

@@ -18,7 +18,7 @@ Partial Class form5
         Me.MonthCalendar5 = New System.Windows.Forms.MonthCalendar
         Me.MainMenu1 = New System.Windows.Forms.MenuStrip
         Me.mnuCiclo = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuCirc = New System.Windows.Forms.ToolStripMenuItem
+        Me.HoyMenstruéToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.sep = New System.Windows.Forms.ToolStripSeparator
         Me.DíasDeMenstruaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -279,7 +279,7 @@ Partial Class form5
         '
         'mnuCiclo
         '
-        Me.mnuCiclo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCirc, Me.sep, Me.DíasDeMenstruaciónToolStripMenuItem, Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem, Me.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem, Me.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem, Me.TiempoDeEmbarazoToolStripMenuItem, Me.SiYaNoMestruasMásToolStripMenuItem})
+        Me.mnuCiclo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoyMenstruéToolStripMenuItem, Me.sep, Me.DíasDeMenstruaciónToolStripMenuItem, Me.DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem, Me.DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem, Me.Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem, Me.TiempoDeEmbarazoToolStripMenuItem, Me.SiYaNoMestruasMásToolStripMenuItem})
         Me.mnuCiclo.Enabled = False
         Me.mnuCiclo.Font = New System.Drawing.Font("Perpetua", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.mnuCiclo.MergeAction = System.Windows.Forms.MergeAction.Remove
@@ -287,14 +287,14 @@ Partial Class form5
         Me.mnuCiclo.Size = New System.Drawing.Size(101, 20)
         Me.mnuCiclo.Text = "Ciclo Menstrual"
         '
-        'mnuCirc
+        'HoyMenstruéToolStripMenuItem
         '
-        Me.mnuCirc.CheckOnClick = True
-        Me.mnuCirc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.mnuCirc.Name = "mnuCirc"
-        Me.mnuCirc.ShortcutKeyDisplayString = ""
-        Me.mnuCirc.Size = New System.Drawing.Size(295, 22)
-        Me.mnuCirc.Text = "Hoy menstrué"
+        Me.HoyMenstruéToolStripMenuItem.CheckOnClick = True
+        Me.HoyMenstruéToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.HoyMenstruéToolStripMenuItem.Name = "HoyMenstruéToolStripMenuItem"
+        Me.HoyMenstruéToolStripMenuItem.ShortcutKeyDisplayString = ""
+        Me.HoyMenstruéToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.HoyMenstruéToolStripMenuItem.Text = "Hoy menstrué"
         '
         'sep
         '

@@ -490,7 +490,7 @@ Partial Public Class form5
         End If
 
         DinámicoToolStripMenuItem.Checked = False
-        mnuCirc.Checked = False
+        HoyMenstruéToolStripMenuItem.Checked = False
         DíasDeMenstruaciónToolStripMenuItem.Checked = False
         DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
         DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False

@@ -320,7 +320,7 @@ SalVacio:
     End Sub
     Private Sub TiempoDeEmbarazoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TiempoDeEmbarazoToolStripMenuItem.Click
         If TiempoDeEmbarazoToolStripMenuItem.Checked = True Then
-            mnuCirc.Checked = False
+            HoyMenstruéToolStripMenuItem.Checked = False
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False
@@ -340,7 +340,7 @@ SalVacio:
     End Sub
     Private Sub SiYaNoMestruasMásToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiYaNoMestruasMásToolStripMenuItem.Click
         If SiYaNoMestruasMásToolStripMenuItem.Checked = True Then
-            mnuCirc.Checked = False
+            HoyMenstruéToolStripMenuItem.Checked = False
             DíasDeMenstruaciónToolStripMenuItem.Checked = False
             DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
             Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False

@@ -471,7 +471,7 @@ errTrueFalse:
 	Private Sub DíasDeMenstruaciónToolStripMenuItem_Click(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles DíasDeMenstruaciónToolStripMenuItem.Click
 		'menstru, modifica estado del check
 		If DíasDeMenstruaciónToolStripMenuItem.Checked = True Then
-			mnuCirc.Checked = False
+			HoyMenstruéToolStripMenuItem.Checked = False
 			DasEntreLaMenstruaciónLaOvulaciónToolStripMenuItem.Checked = False
 			DiasEntreLaMenstruaciónYLaOvulaciónToolStripMenuItem.Checked = False
 			Dias1EntreLaOvulaciónYLaMestruaciónToolStripMenuItem.Checked = False

@@ -44,7 +44,7 @@ Imports VB = Microsoft.VisualBasic
 	''' Controls declared WithEvents can be wired through Handles clauses in the other part of this
 	''' partial class. Renaming one here breaks those clauses at compile time.
 	''' </summary>
-	Public WithEvents mnuCirc As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents HoyMenstruéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents sep As System.Windows.Forms.ToolStripSeparator
 	Public WithEvents DíasDeMenstruaciónToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents mnuCiclo As System.Windows.Forms.ToolStripMenuItem

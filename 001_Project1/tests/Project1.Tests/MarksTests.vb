@@ -14,8 +14,8 @@ Public Class MarksTests
     <Fact> Sub CycleStageIsCheckedAloneAndShown()
         LogIn()
         With Forms.form5
-            Mark(.DíasDeMenstruaciónToolStripMenuItem, .mnuCirc, .Label3, "Menstruasté Hoy...")
-            Mark(.mnuCirc, .TiempoDeEmbarazoToolStripMenuItem, .Label3, "Tiempo de embarazo")
+            Mark(.DíasDeMenstruaciónToolStripMenuItem, .HoyMenstruéToolStripMenuItem, .Label3, "Menstruasté Hoy...")
+            Mark(.HoyMenstruéToolStripMenuItem, .TiempoDeEmbarazoToolStripMenuItem, .Label3, "Tiempo de embarazo")
         End With
     End Sub
 
@@ -36,12 +36,12 @@ Public Class MarksTests
     <Fact> Sub ClearingHidesEveryMark()
         LogIn()
         With Forms.form5
-            Click(.mnuCirc)
+            Click(.HoyMenstruéToolStripMenuItem)
             Click(.DinámicoToolStripMenuItem)
             Click(.FatigaToolStripMenuItem)
             Assert.True(.Label13.Visible)
             Click(.Label13)
-            Assert.False(.mnuCirc.Checked OrElse .DinámicoToolStripMenuItem.Checked)
+            Assert.False(.HoyMenstruéToolStripMenuItem.Checked OrElse .DinámicoToolStripMenuItem.Checked)
             Assert.False(.Label2.Visible OrElse .Label3.Visible OrElse .Label5.Visible OrElse .Label13.Visible)
         End With
     End Sub

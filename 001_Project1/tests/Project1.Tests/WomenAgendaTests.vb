@@ -8,7 +8,7 @@ Public Class WomenAgendaTests
 
     ' After "Hoy menstrué" and a mood, a new entry with a note is saved.
     Private Sub SaveEntry()
-        Click(Forms.form5.mnuCirc)
+        Click(Forms.form5.HoyMenstruéToolStripMenuItem)
         Click(Forms.form5.SociableToolStripMenuItem)
         Click(Forms.Form6.PictureBox3)
         Forms.Form6.TextBox5.Text = "Hoy me siento bien"
@@ -66,7 +66,7 @@ Public Class WomenAgendaTests
     <Fact> Sub NewEntryOnAWaningFullMoonTellsItsTexts()
         OpenAgenda()
         Forms.form5.Label14.Text = "Luna llena camino a menguante"
-        Click(Forms.form5.mnuCirc)
+        Click(Forms.form5.HoyMenstruéToolStripMenuItem)
         Click(Forms.Form6.PictureBox3)
         Assert.Equal("hecho en visual 10", Forms.Form6.Text3.Text)
     End Sub
