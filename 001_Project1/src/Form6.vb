@@ -1116,6 +1116,7 @@ Partial Public Class Form6
         Form5.Timer1.Enabled = False
         Form5.Timer2.Enabled = False
         Form5.Timer3.Enabled = False
+        Form5.PictureBox3.Visible = False
         Form5.PictureBox3.BorderStyle = BorderStyle.None
         Form5.PictureBox3.BackColor = Color.White
         Form5.mnuCiclo.BackColor = Color.White

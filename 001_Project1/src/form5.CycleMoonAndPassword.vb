@@ -169,6 +169,7 @@ Partial Public Class form5
         InVisiblePic()
         Timer1.Enabled = False
         Timer2.Enabled = False
+        PictureBox3.Visible = False
         PictureBox3.BorderStyle = BorderStyle.None
         PictureBox3.BackColor = Color.White
         mnuCiclo.BackColor = Color.White
@@ -468,6 +469,7 @@ Partial Public Class form5
         ' 1 asks for a normal window.
         ShellExecute(Me.Handle.ToInt32, cmd, programa, vbNullString, vbNullString, 1)
         Timer1.Enabled = False
+        PictureBox3.Visible = False
         PictureBox3.BorderStyle = BorderStyle.None
         PictureBox3.BackColor = Color.White
         mnuCiclo.BackColor = Color.White

@@ -180,6 +180,7 @@ Partial Public Class form5
         MonthCalendar6.Visible = False
 
         Call InVisiblePic()
+        PictureBox3.Visible = False
         PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
         PictureBox3.BackColor = System.Drawing.Color.White
         mnuCiclo.BackColor = System.Drawing.Color.White

@@ -507,6 +507,7 @@ errTrueFalse:
 		Timer1.Enabled = False
 		Timer2.Enabled = False
 		Timer3.Enabled = False
+		PictureBox3.Visible = False
 		PictureBox3.BorderStyle = BorderStyle.None
 		PictureBox3.BackColor = System.Drawing.Color.White
 		mnuCiclo.BackColor = System.Drawing.Color.White

@@ -72,6 +72,27 @@ Friend Module Program
         Return Page.ToString()
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal Name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (ByVal Display As IntPtr) As IntPtr
+    Private Declare Function XTranslateCoordinates Lib "libX11.so.6" (ByVal Display As IntPtr, ByVal From As IntPtr, ByVal Into As IntPtr,
+        ByVal X As Integer, ByVal Y As Integer, ByRef IntoX As Integer, ByRef IntoY As Integer, ByRef Child As IntPtr) As Boolean
+
+    ''' <summary>
+    ''' The control that a click in the middle of the target reaches: the one whose window the X server finds on top there.
+    ''' </summary>
+    Function ControlHit(ByVal Target As Control) As Control
+        Static Display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Application.DoEvents()
+        Dim Middle As Point = Target.PointToScreen(New Point(Target.Width \ 2, Target.Height \ 2))
+        Dim Window As IntPtr = XDefaultRootWindow(Display), Child As IntPtr, X As Integer, Y As Integer
+        Dim Hit As Control = Nothing
+        Do While XTranslateCoordinates(Display, XDefaultRootWindow(Display), Window, Middle.X, Middle.Y, X, Y, Child) AndAlso Child <> IntPtr.Zero
+            Window = Child
+            Hit = If(Control.FromHandle(Window), Hit)
+        Loop
+        Return Hit
+    End Function
+
     Sub PickDate(ByVal Calendar As MonthCalendar, ByVal Day As Date)
         Calendar.SetDate(Day)
         Raise(Calendar, "DateSelected", New DateRangeEventArgs(Day, Day))

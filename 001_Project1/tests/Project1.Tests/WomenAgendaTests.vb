@@ -120,4 +120,16 @@ Public Class WomenAgendaTests
         Assert.Equal("Luna", File.ReadAllLines("nombre.Age")(0))
         Assert.Equal("Hola, todo lo mejor para vos ", Forms.Form6.Label8.Text)
     End Sub
+
+    ' Going home while the hint's pink frame shows leaves the icon in front of the frame, where its clicks reach it.
+    <Fact> Sub IconStaysInFrontOfItsFrameAfterGoingHome()
+        LogIn()
+        With Forms.form5
+            Raise(.Timer1, "Tick", EventArgs.Empty)
+            Raise(.Timer2, "Tick", EventArgs.Empty)
+            Click(.PictureBox1)
+            Click(.mnuCiclo)
+            Assert.Same(.PictureBox1, ControlHit(.PictureBox1))
+        End With
+    End Sub
 End Class
